@@ -1,0 +1,31 @@
+Imports System.Reflection
+
+Public NotInheritable Class AboutBox1
+
+    Private Sub AboutBox1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Set the title of the form.
+        Dim ApplicationTitle As String
+        ' When no title is set, the assembly name without its extension is used instead.
+        If My.Application.Info.Title <> "" Then
+            ApplicationTitle = My.Application.Info.Title
+        Else
+            ApplicationTitle = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
+        End If
+        Me.Text = String.Format("About {0}", ApplicationTitle)
+        ' Initialize all of the text displayed on the About Box.
+        Me.LabelProductName.Text = My.Application.Info.ProductName
+        Me.LabelVersion.Text = String.Format("Version {0}", My.Application.Info.Version.ToString)
+        Me.LabelCopyright.Text = My.Application.Info.Copyright
+        Me.LabelCompanyName.Text = My.Application.Info.CompanyName
+        ' The description gains two extra lines, one for the disk serial and one for the
+        ' application ID.
+        Me.TextBoxDescription.Text = My.Application.Info.Description & vbCrLf & _
+        "Hard Disk serial number is " & HardDiskID & vbCrLf & "Application ID is " & ApplicationID
+    End Sub
+
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OKButton.Click
+        ' Esc also lands here, because this button is the form's CancelButton.
+        Me.Close()
+    End Sub
+
+End Class
