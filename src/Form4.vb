@@ -360,4 +360,20 @@ Partial Public Class Form4
         Label172.BackColor = Color.Orange
     End Sub
 
+    ''' <summary>
+    ''' The step buttons open the other steps in the same main window. Button4 is this step and stays
+    ''' disabled in the designer.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form1.MdiParent = Me.MdiParent : Form1.Show()
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Form2.MdiParent = Me.MdiParent : Form2.Show()
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Form3.MdiParent = Me.MdiParent : Form3.Show()
+    End Sub
+
 End Class
