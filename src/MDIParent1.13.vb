@@ -1,5 +1,5 @@
 Imports System.Security.Cryptography
-Imports PDFCreator.clsPDFCreator
+Imports WindowsApplication1.clsPDFCreator
 Imports adrManager
 Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form

@@ -10,6 +10,8 @@ Partial Public Class MDIParent1
     Private ValidUntilInt As TimeSpan
     Private ExpireDate As DateTime
 
+    Private Declare Auto Function GetVolumeInformation Lib "kernel32.dll" (ByVal lpRootPathName As String, ByVal lpVolumeNameBuffer As String, ByVal nVolumeNameSize As Integer, ByRef lpVolumeSerialNumber As Integer, ByRef lpMaximumComponentLength As Integer, ByRef lpFileSystemFlags As Integer, ByVal lpFileSystemNameBuffer As String, ByVal nFileSystemNameSize As Integer) As Integer
+
 
     Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
@@ -321,7 +323,7 @@ Partial Public Class MDIParent1
 
 #Region "PDF Creator"
 
-    Dim clPDF As clsPDFCreator
+    Dim clPDF As New clsPDFCreator
 
     Private Sub PrintToolItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click, PrintToolStripMenuItem.Click
         Dim oSaveFileDialog As New SaveFileDialog
