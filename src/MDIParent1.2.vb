@@ -187,7 +187,7 @@ Partial Public Class MDIParent1
         Form8.Show()
     End Sub
 
-    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click
+    Private Sub ContentsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContentsToolStripMenuItem.Click, HelpToolStripButton.Click
         ' Shows the help file named by HelpProvider1.HelpNamespace.
         Help.ShowHelp(Me, HelpProvider1.HelpNamespace)
     End Sub

@@ -13,7 +13,7 @@ Partial Public Class MDIParent1
     Private Declare Auto Function GetVolumeInformation Lib "kernel32.dll" (ByVal lpRootPathName As String, ByVal lpVolumeNameBuffer As String, ByVal nVolumeNameSize As Integer, ByRef lpVolumeSerialNumber As Integer, ByRef lpMaximumComponentLength As Integer, ByRef lpFileSystemFlags As Integer, ByVal lpFileSystemNameBuffer As String, ByVal nFileSystemNameSize As Integer) As Integer
 
 
-    Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MDIParent1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         HelpProvider1.HelpNamespace = LfPath & "\common\help\HELP.htm"
 
@@ -210,7 +210,7 @@ Partial Public Class MDIParent1
     End Sub
 
 
-    Dim objRandom As Random
+    Dim objRandom As New Random
     Public Function GetRandomNumber(Optional ByVal Low As Int32 = 1, Optional ByVal High As Int32 = 100) As Int32
         Return objRandom.Next(Low, High + 1)
     End Function
@@ -389,7 +389,7 @@ Partial Public Class MDIParent1
 
     End Sub
 
-    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
+    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click, PrintPreviewToolStripButton.Click
         Try
 
             PrintPreviewDialog1.Document = PrintDocument1

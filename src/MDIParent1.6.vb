@@ -315,10 +315,12 @@ PrintAreaWidthinMM, BlockHeight)
             End Select
         End If
 
-        ' Case 2 ends the job with PageNumber at 3. It has to be 0 again before another job
-        ' starts, because a value above 2 matches no case and the job would produce a single blank
-        ' page.
+        ' Case 2 ends the job with PageNumber at 3; BeginPrint sets it to 0 again for the next job.
         PageNumber += 1
+    End Sub
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint
+        PageNumber = 0
     End Sub
     Private Sub ExportPDFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportPDFToolStripMenuItem.Click
         Dim SaveFileDialog1 As New SaveFileDialog()

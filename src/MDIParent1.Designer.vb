@@ -4,6 +4,7 @@ Partial Class MDIParent1
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.MenuStrip = New System.Windows.Forms.MenuStrip()
         Me.FileMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -56,7 +57,19 @@ Partial Class MDIParent1
         Me.HelpToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.StatusStrip = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.ToolTip = New System.Windows.Forms.ToolTip()
+        Me.GreekToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExportPDFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StudyInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GeneralInfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BuildingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SupportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RegisterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument()
+        Me.PrintPreviewDialog1 = New System.Windows.Forms.PrintPreviewDialog()
+        Me.PrintDialog1 = New System.Windows.Forms.PrintDialog()
+        Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog()
+        Me.ToolTip = New System.Windows.Forms.ToolTip(Me.components)
         Me.MenuStrip.SuspendLayout()
         Me.ToolStrip.SuspendLayout()
         Me.StatusStrip.SuspendLayout()
@@ -70,7 +83,7 @@ Partial Class MDIParent1
         '
         'FileMenu
         '
-        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.ToolStripSeparator3, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ToolStripSeparator4, Me.PrintToolStripMenuItem, Me.PrintPreviewToolStripMenuItem, Me.PrintSetupToolStripMenuItem, Me.ToolStripSeparator5, Me.ExitToolStripMenuItem})
+        Me.FileMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItem, Me.OpenToolStripMenuItem, Me.ToolStripSeparator3, Me.SaveToolStripMenuItem, Me.SaveAsToolStripMenuItem, Me.ExportPDFToolStripMenuItem, Me.ToolStripSeparator4, Me.PrintToolStripMenuItem, Me.PrintPreviewToolStripMenuItem, Me.PrintSetupToolStripMenuItem, Me.ToolStripSeparator5, Me.ExitToolStripMenuItem})
         Me.FileMenu.Name = "FileMenu"
         Me.FileMenu.Text = "&File"
         '
@@ -200,7 +213,7 @@ Partial Class MDIParent1
         '
         'LanguageToolStripMenuItem
         '
-        Me.LanguageToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EnglishToolStripMenuItem})
+        Me.LanguageToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GreekToolStripMenuItem, Me.EnglishToolStripMenuItem})
         Me.LanguageToolStripMenuItem.Name = "LanguageToolStripMenuItem"
         Me.LanguageToolStripMenuItem.Text = "&Language"
         '
@@ -247,7 +260,7 @@ Partial Class MDIParent1
         '
         'HelpMenu
         '
-        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContentsToolStripMenuItem, Me.IndexToolStripMenuItem, Me.SearchToolStripMenuItem, Me.ToolStripSeparator8, Me.AboutToolStripMenuItem})
+        Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ContentsToolStripMenuItem, Me.IndexToolStripMenuItem, Me.SearchToolStripMenuItem, Me.ToolStripSeparator8, Me.StudyInfoToolStripMenuItem, Me.SupportToolStripMenuItem, Me.RegisterToolStripMenuItem, Me.AboutToolStripMenuItem})
         Me.HelpMenu.Name = "HelpMenu"
         Me.HelpMenu.Text = "&Help"
         '
@@ -333,6 +346,50 @@ Partial Class MDIParent1
         '
         Me.ToolStripStatusLabel.Name = "ToolStripStatusLabel"
         Me.ToolStripStatusLabel.Text = "Status"
+        '
+        'GreekToolStripMenuItem
+        '
+        Me.GreekToolStripMenuItem.Name = "GreekToolStripMenuItem"
+        Me.GreekToolStripMenuItem.Text = "Greek"
+        '
+        'ExportPDFToolStripMenuItem
+        '
+        Me.ExportPDFToolStripMenuItem.Name = "ExportPDFToolStripMenuItem"
+        Me.ExportPDFToolStripMenuItem.Text = "Export PDF..."
+        '
+        'StudyInfoToolStripMenuItem
+        '
+        Me.StudyInfoToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.GeneralInfoToolStripMenuItem, Me.BuildingToolStripMenuItem})
+        Me.StudyInfoToolStripMenuItem.Name = "StudyInfoToolStripMenuItem"
+        Me.StudyInfoToolStripMenuItem.Text = "Study info"
+        '
+        'GeneralInfoToolStripMenuItem
+        '
+        Me.GeneralInfoToolStripMenuItem.Name = "GeneralInfoToolStripMenuItem"
+        Me.GeneralInfoToolStripMenuItem.Text = "General info"
+        '
+        'BuildingToolStripMenuItem
+        '
+        Me.BuildingToolStripMenuItem.Name = "BuildingToolStripMenuItem"
+        Me.BuildingToolStripMenuItem.Text = "Building"
+        '
+        'SupportToolStripMenuItem
+        '
+        Me.SupportToolStripMenuItem.Name = "SupportToolStripMenuItem"
+        Me.SupportToolStripMenuItem.Text = "Support"
+        '
+        'RegisterToolStripMenuItem
+        '
+        Me.RegisterToolStripMenuItem.Name = "RegisterToolStripMenuItem"
+        Me.RegisterToolStripMenuItem.Text = "Register"
+        '
+        'PrintPreviewDialog1
+        '
+        Me.PrintPreviewDialog1.Name = "PrintPreviewDialog1"
+        '
+        'PrintDialog1
+        '
+        Me.PrintDialog1.UseEXDialog = True
         '
         'MDIParent1
         '

@@ -93,22 +93,21 @@ Public Class Form3Tests
     Public Sub StepButtonsMoveBetweenScreensInTheMainWindow()
         Ui.Run(Sub()
                    SetStudy()
-                   Using main As New MDIParent1()
-                       main.Show()
-                       Dim f4 = WindowsApplication1.My.MyProject.Forms.Form4
-                       f4.MdiParent = main
-                       f4.Show()
-                       f4.Button3.PerformClick()
-                       Dim f3 = WindowsApplication1.My.MyProject.Forms.Form3
-                       Assert.Same(main, f3.MdiParent)
-                       Assert.True(f3.Visible)
-                       f4.Close()
-                       f3.Button4.PerformClick()
-                       Dim again = WindowsApplication1.My.MyProject.Forms.Form4
-                       Assert.NotSame(f4, again)
-                       Assert.Same(main, again.MdiParent)
-                       Assert.True(again.Visible)
-                   End Using
+                   Dim main = Ui.MainWindow()
+                   main.Show()
+                   Dim f4 = WindowsApplication1.My.MyProject.Forms.Form4
+                   f4.MdiParent = main
+                   f4.Show()
+                   f4.Button3.PerformClick()
+                   Dim f3 = WindowsApplication1.My.MyProject.Forms.Form3
+                   Assert.Same(main, f3.MdiParent)
+                   Assert.True(f3.Visible)
+                   f4.Close()
+                   f3.Button4.PerformClick()
+                   Dim again = WindowsApplication1.My.MyProject.Forms.Form4
+                   Assert.NotSame(f4, again)
+                   Assert.Same(main, again.MdiParent)
+                   Assert.True(again.Visible)
                End Sub)
     End Sub
 

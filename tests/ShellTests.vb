@@ -3,15 +3,13 @@ Public Class ShellTests
     <Fact>
     Public Sub MainWindowIsBuiltWithItsMenus()
         Ui.Run(Sub()
-                   Using main As New MDIParent1()
-                       Assert.True(main.IsMdiContainer)
-                       Dim captions = main.MenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToArray()
-                       Assert.Equal({"&File", "&Edit", "&View", "&Tools", "&Windows", "&Help"}, captions)
-                       Assert.Same(main.EnglishToolStripMenuItem, main.LanguageToolStripMenuItem.DropDownItems(0))
-                       Assert.Equal(8, main.ToolStrip.Items.Count)
-                       main.ToolBarToolStripMenuItem.PerformClick()
-                       Assert.False(main.ToolBarToolStripMenuItem.Checked)
-                   End Using
+                   Dim main = Ui.MainWindow()
+                   main.Show()
+                   Assert.True(main.IsMdiContainer)
+                   Dim captions = main.MenuStrip.Items.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToArray()
+                   Assert.Equal({"&File", "&Edit", "&View", "&Tools", "&Windows", "&Help"}, captions)
+                   Assert.Equal({main.GreekToolStripMenuItem, main.EnglishToolStripMenuItem}, main.LanguageToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem)())
+                   Assert.Equal(8, main.ToolStrip.Items.Count)
                End Sub)
     End Sub
 

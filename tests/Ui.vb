@@ -50,4 +50,56 @@ Friend Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
+    Private Unhooked As MDIParent1
+
+    ''' <summary>
+    ''' The program's main window (its default instance, as the forms reach it), with its Load
+    ''' taken off: tests begin behind the licence check that Load runs.
+    ''' </summary>
+    Public Function MainWindow() As MDIParent1
+        Dim main = WindowsApplication1.My.MyProject.Forms.MDIParent1
+        If main IsNot Unhooked Then
+            RemoveHandler main.Load, DirectCast([Delegate].CreateDelegate(GetType(EventHandler), main, "MDIParent1_Load"), EventHandler)
+            Unhooked = main
+        End If
+        Return main
+    End Function
+
 End Module
+
+''' <summary>
+''' Answers the next modal file dialog as a user would: a timer, started before the dialog opens,
+''' types the file name into the dialog's file-name box and clicks Save or Open.
+''' </summary>
+Friend Class FileDialogAnswer
+    Private WithEvents Clock As New System.Windows.Forms.Timer With {.Interval = 100}
+    Private ReadOnly FileName As String
+
+    Public Sub New(fileName As String)
+        Me.FileName = fileName
+        Clock.Start()
+    End Sub
+
+    Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
+        For Each f As Form In Application.OpenForms
+            Dim box = Find(Of ComboBox)(f, Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+            Dim button = Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open")
+            If box IsNot Nothing AndAlso button IsNot Nothing Then
+                Clock.Stop()
+                box.Text = FileName
+                button.PerformClick()
+                Return
+            End If
+        Next
+    End Sub
+
+    Private Shared Function Find(Of T As Control)(parent As Control, match As Func(Of T, Boolean)) As T
+        For Each c As Control In parent.Controls
+            Dim hit = TryCast(c, T)
+            If hit IsNot Nothing AndAlso match(hit) Then Return hit
+            hit = Find(Of T)(c, match)
+            If hit IsNot Nothing Then Return hit
+        Next
+        Return Nothing
+    End Function
+End Class
