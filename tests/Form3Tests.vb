@@ -8,7 +8,6 @@ Public Class Form3Tests
     ''' </summary>
     Private Shared Function Study() As Form3
         Dim forms = WindowsApplication1.My.MyProject.Forms
-        forms.Form1 = Nothing : forms.Form2 = Nothing : forms.Form3 = Nothing : forms.Form4 = Nothing
         Dim f1 = forms.Form1
         f1.Show()                                                                ' Load lists the building types
         f1.TextBox1.Text = "40"                                                  ' Td
@@ -163,7 +162,6 @@ Public Class Form3Tests
                    Dim main = Ui.MainWindow()
                    main.Show()
                    Dim forms = WindowsApplication1.My.MyProject.Forms
-                   forms.Form1 = Nothing : forms.Form2 = Nothing : forms.Form3 = Nothing : forms.Form4 = Nothing
                    forms.Form1.MdiParent = main
                    forms.Form1.Show()
                    Dim screens As Func(Of Form)() = {Function() forms.Form1, Function() forms.Form2, Function() forms.Form3, Function() forms.Form4}

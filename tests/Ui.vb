@@ -37,6 +37,10 @@ Friend Module Ui
                                  ArrayDeclarations()
                                  Started = True
                              End If
+                             ' Each test starts with new screens, as a new session of the program would.
+                             With WindowsApplication1.My.MyProject.Forms
+                                 .Form1 = Nothing : .Form2 = Nothing : .Form3 = Nothing : .Form4 = Nothing : .Form5 = Nothing
+                             End With
                              body()
                          Catch ex As Exception
                              failure = ex
