@@ -33,8 +33,9 @@ Partial Public Class MDIParent1
     ByVal sender As Object, ByVal e As EventArgs) _
     Handles OpenToolStripButton.Click, OpenToolStripMenuItem.Click
         ' Holds indices 0 to 100. The file's field order alone decides which control gets which
-        ' value; only 0 to 90 are read below.
-        Dim fields(100) As String
+        ' value; only 0 to 90 are read below. Object, not String: a field that a skipped line
+        ' leaves unset is Nothing, which Checked takes as False (a Nothing String would throw).
+        Dim fields(100) As Object
         'opens a file explorer dialog box which allows the user to choose a file
         Dim OFD As OpenFileDialog = New OpenFileDialog()
         OFD.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
@@ -91,8 +92,8 @@ Partial Public Class MDIParent1
             Form1.ComboBox6.SelectedItem = fields(15)
             Form1.ComboBox8.SelectedItem = fields(16)
             Form1.TextBox10.Text = fields(17)
-            ' Checked takes an implicit string-to-Boolean conversion, so these fields must hold
-            ' True, False or a number.
+            ' Checked takes an implicit conversion to Boolean, so these fields must hold True,
+            ' False, a number or nothing.
             Form1.RadioButton1.Checked = fields(18)
             Form1.RadioButton2.Checked = fields(19)
             Form1.RadioButton3.Checked = fields(20)
