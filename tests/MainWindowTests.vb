@@ -326,10 +326,17 @@ Friend Class MessageAnswer
         Clock.Start()
     End Sub
 
+    Private Answered As Form
+
+    ' Clicks again on every tick until the box has closed, as FileDialogAnswer does.
     Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
+        If Answered IsNot Nothing AndAlso Not Application.OpenForms.Cast(Of Form)().Contains(Answered) Then
+            Clock.Stop()
+            Return
+        End If
         For Each f As Form In Application.OpenForms
             If f.GetType().Name = "MessageBoxForm" Then
-                Clock.Stop()
+                Answered = f
                 Text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
                 f.Controls.OfType(Of Button)().First().PerformClick()
                 Return

@@ -11,7 +11,7 @@ Public Class PrintTests
         Using clock As New Timer With {.Interval = 100}
             AddHandler clock.Tick, Sub()
                                        ticks += 1
-                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal).ToArray()
+                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(m) m.Modal AndAlso m.Visible).ToArray()
                                            If ticks > 100 Then
                                                f.Close()
                                            ElseIf ready(f) Then

@@ -10,24 +10,28 @@ Imports System.Threading
 Friend Module Ui
 
     Private ReadOnly Work As New BlockingCollection(Of Action)
-    Private ReadOnly Worker As Thread = StartWorker()
+    Private Worker As Thread
     Private Started As Boolean
 
-    Private Function StartWorker() As Thread
-        Dim t As New Thread(Sub()
-                                For Each a In Work.GetConsumingEnumerable()
+    ' Started on the first Run, not while the module is being initialised: the thread reads the
+    ' queue only through its own reference.
+    Private Sub StartWorker()
+        Dim queue = Work
+        Worker = New Thread(Sub()
+                                For Each a In queue.GetConsumingEnumerable()
                                     a()
                                 Next
                             End Sub)
-        t.IsBackground = True
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        Return t
-    End Function
+        Worker.Name = "UI"
+        Worker.IsBackground = True
+        Worker.SetApartmentState(ApartmentState.STA)
+        Worker.Start()
+    End Sub
 
     ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
     Public Sub Run(body As Action)
         Dim failure As Exception = Nothing
+        If Worker Is Nothing Then StartWorker()
         Using done As New ManualResetEventSlim()
             Work.Add(Sub()
                          Try
@@ -84,12 +88,20 @@ Friend Class FileDialogAnswer
         Clock.Start()
     End Sub
 
+    Private Answered As Form
+
+    ' Clicks again on every tick until the dialog has closed: a click that comes before the
+    ' dialog is fully shown is lost.
     Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
+        If Answered IsNot Nothing AndAlso Not Application.OpenForms.Cast(Of Form)().Contains(Answered) Then
+            Clock.Stop()
+            Return
+        End If
         For Each f As Form In Application.OpenForms
             Dim box = Find(Of ComboBox)(f, Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
             Dim button = Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open")
             If box IsNot Nothing AndAlso button IsNot Nothing Then
-                Clock.Stop()
+                Answered = f
                 box.Text = FileName
                 button.PerformClick()
                 Return
