@@ -46,10 +46,10 @@ Friend Module Ui
                                  .Form1 = Nothing : .Form2 = Nothing : .Form3 = Nothing : .Form4 = Nothing : .Form5 = Nothing
                              End With
                              body()
+                             Application.DoEvents()
                          Catch ex As Exception
                              failure = ex
                          Finally
-                             Application.DoEvents()
                              done.Set()
                          End Try
                      End Sub)
