@@ -74,21 +74,15 @@ Public Class Form1
 
     ' The step buttons only show the other steps. Form1 is not closed, since saving reads it.
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Form2.MdiParent = Me.MdiParent
-        Form2.Show()
-        Form2.BringToFront()
+        ShowStep(Form2, Me.MdiParent)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Form3.MdiParent = Me.MdiParent
-        Form3.Show()
-        Form3.BringToFront()
+        ShowStep(Form3, Me.MdiParent)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Form4.MdiParent = Me.MdiParent
-        Form4.Show()
-        Form4.BringToFront()
+        ShowStep(Form4, Me.MdiParent)
     End Sub
 
     ''' <summary>

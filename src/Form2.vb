@@ -51,18 +51,15 @@ Public Class Form2
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Form1.MdiParent = Me.MdiParent
-        Form1.Show()
+        ShowStep(Form1, Me.MdiParent)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Form3.MdiParent = Me.MdiParent
-        Form3.Show()
+        ShowStep(Form3, Me.MdiParent)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Form4.MdiParent = Me.MdiParent
-        Form4.Show()
+        ShowStep(Form4, Me.MdiParent)
     End Sub
 
     ''' <summary>

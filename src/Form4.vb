@@ -365,15 +365,15 @@ Partial Public Class Form4
     ''' disabled in the designer.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Form1.MdiParent = Me.MdiParent : Form1.Show()
+        ShowStep(Form1, Me.MdiParent)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Form2.MdiParent = Me.MdiParent : Form2.Show()
+        ShowStep(Form2, Me.MdiParent)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Form3.MdiParent = Me.MdiParent : Form3.Show()
+        ShowStep(Form3, Me.MdiParent)
     End Sub
 
 End Class

@@ -32,8 +32,7 @@ Public Class Form5
 
     ' OK leads into step 1, as a child of the main window.
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Form1.MdiParent = MDIParent1
-        Form1.Show()
+        ShowStep(Form1, MDIParent1)
         Me.Close()
     End Sub
 

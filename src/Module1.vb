@@ -447,4 +447,14 @@ Module Module1
         Dim sh As Integer = Screen.PrimaryScreen.Bounds.Height()
         ScreenResolution = sw & " X " & sh
     End Function
+    ''' <summary>
+    ''' Shows a step screen as a child of the main window and in front of the other steps, as the
+    ''' step buttons of Form1..Form4 and Form5's OK do. A screen already open is only brought to
+    ''' the front.
+    ''' </summary>
+    Public Sub ShowStep(ByVal StepForm As Form, ByVal MainWindow As Form)
+        StepForm.MdiParent = MainWindow
+        StepForm.Show()
+        StepForm.BringToFront()
+    End Sub
 End Module

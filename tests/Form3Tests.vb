@@ -165,7 +165,7 @@ Public Class Form3Tests
                    forms.Form1.MdiParent = main
                    forms.Form1.Show()
                    Dim screens As Func(Of Form)() = {Function() forms.Form1, Function() forms.Form2, Function() forms.Form3, Function() forms.Form4}
-                   ' Each screen's Button1..4 shows step 1..4 as a child of the main window; its own is disabled.
+                   ' Each screen's Button1..4 shows step 1..4 in front, as a child of the main window; its own is disabled.
                    For i = 0 To 3
                        Dim from = screens(i)()
                        For j = 0 To 3
@@ -176,6 +176,7 @@ Public Class Form3Tests
                                b.PerformClick()
                                Dim shown = screens(j)()
                                Assert.True(shown.Visible And shown.MdiParent Is main, from.Name & " -> " & shown.Name)
+                               Assert.Same(shown, shown.Parent.Controls(0))
                            End If
                        Next
                    Next
