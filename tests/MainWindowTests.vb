@@ -319,28 +319,12 @@ End Class
 ''' Mono the box is a form of its own that draws its text from a private field.
 ''' </summary>
 Friend Class MessageAnswer
-    Private WithEvents Clock As New System.Windows.Forms.Timer With {.Interval = 100}
+    Inherits DialogAnswer
     Public Text As String
 
-    Public Sub New()
-        Clock.Start()
-    End Sub
-
-    Private Answered As Form
-
-    ' Clicks again on every tick until the box has closed, as FileDialogAnswer does.
-    Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
-        If Answered IsNot Nothing AndAlso Not Application.OpenForms.Cast(Of Form)().Contains(Answered) Then
-            Clock.Stop()
-            Return
-        End If
-        For Each f As Form In Application.OpenForms
-            If f.GetType().Name = "MessageBoxForm" Then
-                Answered = f
-                Text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
-                f.Controls.OfType(Of Button)().First().PerformClick()
-                Return
-            End If
-        Next
-    End Sub
+    Protected Overrides Function Fill(f As Form) As Button
+        If f.GetType().Name <> "MessageBoxForm" Then Return Nothing
+        Text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+        Return f.Controls.OfType(Of Button)().First()
+    End Function
 End Class

@@ -76,38 +76,56 @@ Friend Module Ui
 End Module
 
 ''' <summary>
-''' Answers the next modal file dialog as a user would: a timer, started before the dialog opens,
-''' types the file name into the dialog's file-name box and clicks Save or Open.
+''' Answers the next modal window as a user would: a timer, started before the window opens,
+''' fills it and clicks its button. It clicks again on every tick until the window has closed:
+''' a click that comes before the window is fully shown is lost.
 ''' </summary>
-Friend Class FileDialogAnswer
+Friend MustInherit Class DialogAnswer
     Private WithEvents Clock As New System.Windows.Forms.Timer With {.Interval = 100}
-    Private ReadOnly FileName As String
+    Private Answered As Form
 
-    Public Sub New(fileName As String)
-        Me.FileName = fileName
+    Protected Sub New()
         Clock.Start()
     End Sub
 
-    Private Answered As Form
+    ' Fills f if it is the awaited window and returns the button to click, else Nothing.
+    Protected MustOverride Function Fill(f As Form) As Button
 
-    ' Clicks again on every tick until the dialog has closed: a click that comes before the
-    ' dialog is fully shown is lost.
     Private Sub Clock_Tick(sender As Object, e As EventArgs) Handles Clock.Tick
         If Answered IsNot Nothing AndAlso Not Application.OpenForms.Cast(Of Form)().Contains(Answered) Then
             Clock.Stop()
             Return
         End If
         For Each f As Form In Application.OpenForms
-            Dim box = Find(Of ComboBox)(f, Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-            Dim button = Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open")
-            If box IsNot Nothing AndAlso button IsNot Nothing Then
+            Dim button = Fill(f)
+            If button IsNot Nothing Then
                 Answered = f
-                box.Text = FileName
                 button.PerformClick()
                 Return
             End If
         Next
     End Sub
+End Class
+
+''' <summary>
+''' Answers the next modal file dialog: types the file name into the dialog's file-name box and
+''' clicks Save or Open.
+''' </summary>
+Friend Class FileDialogAnswer
+    Inherits DialogAnswer
+    Private ReadOnly FileName As String
+
+    Public Sub New(fileName As String)
+        Me.FileName = fileName
+    End Sub
+
+    Protected Overrides Function Fill(f As Form) As Button
+        Dim box = Find(Of ComboBox)(f, Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+        Dim button = Find(Of Button)(f, Function(b) b.Text.Replace("&", "") = "Save" OrElse b.Text.Replace("&", "") = "Open")
+        If box Is Nothing OrElse button Is Nothing Then Return Nothing
+        box.Text = FileName
+        Return button
+    End Function
 
     Private Shared Function Find(Of T As Control)(parent As Control, match As Func(Of T, Boolean)) As T
         For Each c As Control In parent.Controls
