@@ -3,8 +3,9 @@ Partial Public Class MDIParent1
 
     ''' <summary>
     ''' Relabels all four step forms in Greek. Captions and list items change, and radio-button and
-    ''' check-box states are left alone. Only ComboBox1 to ComboBox3 on Form1 get their earlier
-    ''' choice mapped to the Greek item; every other list is refilled without restoring a selection.
+    ''' check-box states are left alone. ComboBox1 to ComboBox3 and ComboBox9 on Form1 get their
+    ''' earlier choice mapped to the Greek item by caption; every other list keeps its choice by
+    ''' position, as both languages list its items in the same order.
     ''' </summary>
     Private Sub GreekToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles GreekToolStripMenuItem.Click
         ' The flag is set before any control is relabelled, so code that reads Module1.Language
@@ -14,6 +15,18 @@ Partial Public Class MDIParent1
         ' Holds a combo box's current text across Items.Clear. The English caption is read first
         ' and then matched to its Greek counterpart once the list is rebuilt.
         Dim str As String
+
+        ' The lists that keep their choice by position, read before they are cleared and set
+        ' again once both forms are rebuilt.
+        Dim Lists() As ComboBox = {Form1.ComboBox4, Form1.ComboBox5, Form1.ComboBox6, Form1.ComboBox7, Form1.ComboBox8,
+            Form1.ComboBox10, Form2.ComboBox1, Form2.ComboBox2, Form2.ComboBox3, Form2.ComboBox4, Form2.ComboBox5,
+            Form2.ComboBox6, Form2.ComboBox7, Form2.ComboBox8, Form2.ComboBox9, Form2.ComboBox10, Form2.ComboBox11,
+            Form2.ComboBox12, Form2.ComboBox13, Form2.ComboBox14, Form2.ComboBox15, Form2.ComboBox16, Form2.ComboBox19,
+            Form2.ComboBox20, Form2.ComboBox21, Form2.ComboBox22}
+        Dim Chosen(UBound(Lists)) As Integer
+        For i As Integer = 0 To UBound(Lists)
+            Chosen(i) = Lists(i).FindStringExact(Lists(i).Text)
+        Next
 
         ' Form1 to Form4 are Visual Basic default form instances. Referencing one creates it if it
         ' does not exist yet, so all four steps are relabelled even if the user has not opened
@@ -83,18 +96,17 @@ Partial Public Class MDIParent1
             .ComboBox1.Items.Add("Καμία")
             .ComboBox1.Items.Add("Αναντικατάστατη")
 
-            ' Only the English captions listed here match. If the box is empty or already shows
-            ' Greek, for example when this menu item is clicked a second time, no case applies and
-            ' ComboBox1.Text is not set.
+            ' Each case names the English caption and the Greek one, so a box that already shows
+            ' Greek, when this menu item is clicked a second time, keeps its choice too. An empty
+            ' box matches no case and ComboBox1.Text is not set.
             Select Case str
-                Case "No heritage value"
+                Case "No heritage value", "Καμία"
                     .ComboBox1.Text = "Καμία"
-                Case "Irreplaceable value"
+                Case "Irreplaceable value", "Αναντικατάστατη"
                     .ComboBox1.Text = "Αναντικατάστατη"
             End Select
 
-            ' The same capture, rebuild and match sequence as ComboBox1, with four English
-            ' captions.
+            ' The same capture, rebuild and match sequence as ComboBox1, with four captions.
             str = .ComboBox2.Text
             .ComboBox2.Items.Clear()
             .ComboBox2.Items.Add("Περιτριγυρισμένο από υψηλότερα αντικείμενα ή δέντρα")
@@ -103,13 +115,13 @@ Partial Public Class MDIParent1
             .ComboBox2.Items.Add("Απομονωμένο πάνω σε ύψωμα")
 
             Select Case str
-                Case "Surrounded by higher objects or trees"
+                Case "Surrounded by higher objects or trees", "Περιτριγυρισμένο από υψηλότερα αντικείμενα ή δέντρα"
                     .ComboBox2.Text = "Περιτριγυρισμένο από υψηλότερα αντικείμενα ή δέντρα"
-                Case "Surrounded by objects or trees of the same height or smaller"
+                Case "Surrounded by objects or trees of the same height or smaller", "Περιτριγυρισμένο από ίσου ή μικρότερου ύψους αντικείμενα ή δέντρα"
                     .ComboBox2.Text = "Περιτριγυρισμένο από ίσου ή μικρότερου ύψους αντικείμενα ή δέντρα"
-                Case "Isolated, no other objects or trees in a distance of 3*H"
+                Case "Isolated, no other objects or trees in a distance of 3*H", "Απομονωμένο, χωρίς ύπαρξη αντικειμένων σε απόσταση 3*H"
                     .ComboBox2.Text = "Απομονωμένο, χωρίς ύπαρξη αντικειμένων σε απόσταση 3*H"
-                Case "Isolated on a hilltop or a knoll"
+                Case "Isolated on a hilltop or a knoll", "Απομονωμένο πάνω σε ύψωμα"
                     .ComboBox2.Text = "Απομονωμένο πάνω σε ύψωμα"
             End Select
 
@@ -120,21 +132,21 @@ Partial Public Class MDIParent1
             .ComboBox3.Items.Add("Αστικό")
             .ComboBox3.Items.Add("Αστικό με ψηλά κτίρια (>20m ύψος)")
 
-            ' Only the four English captions below are translated; any other text leaves
+            ' Only the four captions below, in either language, are matched; any other text leaves
             ' ComboBox3.Text unset.
             Select Case str
-                Case "Rural"
+                Case "Rural", "Απομονωμένο"
                     .ComboBox3.Text = "Απομονωμένο"
-                Case "Suburban"
+                Case "Suburban", "Ημιαστικό"
                     .ComboBox3.Text = "Ημιαστικό"
-                Case "Urban"
+                Case "Urban", "Αστικό"
                     .ComboBox3.Text = "Αστικό"
-                Case "Isolated on a hilltop or a knoll"
+                Case "Urban with tall buildings (>20m tall)", "Αστικό με ψηλά κτίρια (>20m ύψος)"
                     .ComboBox3.Text = "Αστικό με ψηλά κτίρια (>20m ύψος)"
             End Select
 
-            ' ComboBox4 to ComboBox10 are cleared without capturing their text first, so nothing
-            ' re-selects a Greek item in them.
+            ' ComboBox4 to ComboBox10 get their choice back by position at the end, but for
+            ' ComboBox9, matched by caption here.
             .ComboBox4.Items.Clear()
             .ComboBox4.Items.Add("Αγροτικό, τσιμέντο")
             .ComboBox4.Items.Add("Μάρμαρο, κεραμικά")
@@ -175,9 +187,17 @@ Partial Public Class MDIParent1
             .ComboBox8.Items.Add("8760 ώρες (24 ώρες ανά ημέρα)")
             .ComboBox8.Items.Add("Άλλο")
 
+            ' Greek lists Yes first and English No first, so the choice is kept by its meaning.
+            str = .ComboBox9.Text
             .ComboBox9.Items.Clear()
             .ComboBox9.Items.Add("Ναι")
             .ComboBox9.Items.Add("Όχι")
+            Select Case str
+                Case "Yes", "Ναι"
+                    .ComboBox9.Text = "Ναι"
+                Case "No", "Όχι"
+                    .ComboBox9.Text = "Όχι"
+            End Select
             .ComboBox10.Items.Clear()
             .ComboBox10.Items.Add("Όχι")
             .ComboBox10.Items.Add("Ναι")
@@ -199,8 +219,8 @@ Partial Public Class MDIParent1
             .CheckBox3.Text = "Καλώδια σηματοδοσίας 1"
             .CheckBox4.Text = "Καλώδια σηματοδοσίας 2"
 
-            ' On Form2 no list keeps its earlier selection. Every ComboBox is cleared and refilled
-            ' with no text captured or matched.
+            ' Every Form2 list is cleared and refilled here, and gets its choice back by position
+            ' at the end.
             .ComboBox1.Items.Clear()
             .ComboBox1.Items.Add("Όχι")
             .ComboBox1.Items.Add("Ναι")
@@ -361,6 +381,10 @@ Partial Public Class MDIParent1
             .ComboBox22.Items.Add("Αμόνωτα καλώδια με πρόβλεψη για αποφυγή βρόχων καλωδίων")
             .ComboBox22.Items.Add("Μονωμένα καλώδια")
         End With
+
+        For i As Integer = 0 To UBound(Lists)
+            Lists(i).SelectedIndex = Chosen(i)
+        Next
 
         ' Every change on Form3 is a caption. The chosen protection level, SPD level and measures
         ' survive because Checked is never touched.

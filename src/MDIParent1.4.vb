@@ -6,15 +6,26 @@ Partial Public Class MDIParent1
 
     ''' <summary>
     ''' Switches all four wizard screens to English in one pass: buttons, labels and group captions
-    ''' get English text and each selection list is rebuilt with English items. Only Form1's
-    ''' ComboBox1 to ComboBox3 carry an earlier Greek choice over; every other list comes back with
-    ''' no choice restored.
+    ''' get English text and each selection list is rebuilt with English items. Form1's ComboBox1
+    ''' to ComboBox3 and ComboBox9 carry the earlier choice over by caption; every other list keeps
+    ''' its choice by position, as both languages list its items in the same order.
     ''' </summary>
     Private Sub EnglishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnglishToolStripMenuItem.Click
         '*********English
         Dim s As String
         ' False is the value this English handler stores in Module1.Language.
         Module1.Language = False
+        ' The lists that keep their choice by position, read before they are cleared and set
+        ' again once both forms are rebuilt.
+        Dim Lists() As ComboBox = {Form1.ComboBox4, Form1.ComboBox5, Form1.ComboBox6, Form1.ComboBox7, Form1.ComboBox8,
+            Form1.ComboBox10, Form2.ComboBox1, Form2.ComboBox2, Form2.ComboBox3, Form2.ComboBox4, Form2.ComboBox5,
+            Form2.ComboBox6, Form2.ComboBox7, Form2.ComboBox8, Form2.ComboBox9, Form2.ComboBox10, Form2.ComboBox11,
+            Form2.ComboBox12, Form2.ComboBox13, Form2.ComboBox14, Form2.ComboBox15, Form2.ComboBox16, Form2.ComboBox19,
+            Form2.ComboBox20, Form2.ComboBox21, Form2.ComboBox22}
+        Dim Chosen(UBound(Lists)) As Integer
+        For i As Integer = 0 To UBound(Lists)
+            Chosen(i) = Lists(i).FindStringExact(Lists(i).Text)
+        Next
         ' Form1 to Form4 are the VB default form instances, so only those instances are relabeled;
         ' a form opened with New would keep its old text.
         With Form1
@@ -83,12 +94,12 @@ Partial Public Class MDIParent1
             .ComboBox1.Items.Clear()
             .ComboBox1.Items.Add("No heritage value")
             .ComboBox1.Items.Add("Irreplaceable value")
-            ' Only the two Greek entries are matched. An empty or already English text matches no
-            ' case, and the rebuilt list is left without a restored choice.
+            ' Each case names the Greek entry and the English one, so an already English text keeps
+            ' its choice too. An empty text matches no case, and no choice is restored.
             Select Case s
-                Case "Καμία"
+                Case "Καμία", "No heritage value"
                     .ComboBox1.Text = "No heritage value"
-                Case "Αναντικατάστατη"
+                Case "Αναντικατάστατη", "Irreplaceable value"
                     .ComboBox1.Text = "Irreplaceable value"
             End Select
             '************************************************************
@@ -100,24 +111,24 @@ Partial Public Class MDIParent1
             .ComboBox2.Items.Add("Surrounded by objects or trees of the same height or smaller")
             .ComboBox2.Items.Add("Isolated, no other objects or trees in a distance of 3*H")
             .ComboBox2.Items.Add("Isolated on a hilltop or a knoll")
-            ' Each Greek location text maps to the English item at the same place in the list. Any
-            ' other text restores nothing.
+            ' Each location text, Greek or English, maps to the English item at the same place in
+            ' the list. Any other text restores nothing.
             Select Case s
-                Case "Περιτριγυρισμένο από υψηλότερα αντικείμενα ή δέντρα"
+                Case "Περιτριγυρισμένο από υψηλότερα αντικείμενα ή δέντρα", "Surrounded by higher objects or trees"
                     .ComboBox2.Text = "Surrounded by higher objects or trees"
-                Case "Περιτριγυρισμένο από ίσου ή μικρότερου ύψους αντικείμενα ή δέντρα"
+                Case "Περιτριγυρισμένο από ίσου ή μικρότερου ύψους αντικείμενα ή δέντρα", "Surrounded by objects or trees of the same height or smaller"
                     .ComboBox2.Text = "Surrounded by objects or trees of the same height or smaller"
-                Case "Απομονωμένο, χωρίς ύπαρξη αντικειμένων σε απόσταση 3*H"
+                Case "Απομονωμένο, χωρίς ύπαρξη αντικειμένων σε απόσταση 3*H", "Isolated, no other objects or trees in a distance of 3*H"
                     .ComboBox2.Text = "Isolated, no other objects or trees in a distance of 3*H"
-                Case "Απομονωμένο πάνω σε ύψωμα"
+                Case "Απομονωμένο πάνω σε ύψωμα", "Isolated on a hilltop or a knoll"
                     .ComboBox2.Text = "Isolated on a hilltop or a knoll"
             End Select
             '************************************************************
 
             '****Structure environment (ComboBox3)
             s = .ComboBox3.Text
-            ' Four environment items are added, and each of the four Greek texts below maps to one
-            ' of them.
+            ' Four environment items are added, and each of the four texts below, Greek or English,
+            ' maps to one of them.
             .ComboBox3.Items.Clear()
             .ComboBox3.Items.Add("Rural")
             .ComboBox3.Items.Add("Suburban")
@@ -125,13 +136,13 @@ Partial Public Class MDIParent1
             .ComboBox3.Items.Add("Urban with tall buildings (>20m tall)")
 
             Select Case s
-                Case "Απομονωμένο"
+                Case "Απομονωμένο", "Rural"
                     .ComboBox3.Text = "Rural"
-                Case "Ημιαστικό"
+                Case "Ημιαστικό", "Suburban"
                     .ComboBox3.Text = "Suburban"
-                Case "Αστικό"
+                Case "Αστικό", "Urban"
                     .ComboBox3.Text = "Urban"
-                Case "Αστικό με ψηλά κτίρια (>20m ύψος)"
+                Case "Αστικό με ψηλά κτίρια (>20m ύψος)", "Urban with tall buildings (>20m tall)"
                     .ComboBox3.Text = "Urban with tall buildings (>20m tall)"
             End Select
 
@@ -179,9 +190,17 @@ Partial Public Class MDIParent1
             .ComboBox8.Items.Add("Other")
 
             '****Protrusion 'ComboBox9 and 'ComboBox10
+            ' Greek lists Yes first and English No first, so ComboBox9 keeps its choice by meaning.
+            s = .ComboBox9.Text
             .ComboBox9.Items.Clear()
             .ComboBox9.Items.Add("No")
             .ComboBox9.Items.Add("Yes")
+            Select Case s
+                Case "Όχι", "No"
+                    .ComboBox9.Text = "No"
+                Case "Ναι", "Yes"
+                    .ComboBox9.Text = "Yes"
+            End Select
             .ComboBox10.Items.Clear()
             .ComboBox10.Items.Add("No")
             .ComboBox10.Items.Add("Yes")
@@ -368,6 +387,10 @@ Partial Public Class MDIParent1
             .ComboBox22.Items.Add("Unshielded cable, precaution to avoid loops")
             .ComboBox22.Items.Add("Shielded cable")
         End With
+
+        For i As Integer = 0 To UBound(Lists)
+            Lists(i).SelectedIndex = Chosen(i)
+        Next
 
         ' Form3 holds the protection measures the user picks, grouped as the five numbered methods
         ' in Label2 to Label6, next to the computed risks.

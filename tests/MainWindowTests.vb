@@ -174,12 +174,26 @@ Public Class MainWindowTests
         Ui.Run(Sub()
                    Restart()
                    Dim main = Shown()
-                   Enter(main, StudyA)
-                   Dim f1 = App.Forms.Form1, f2 = App.Forms.Form2, f3 = App.Forms.Form3, f4 = App.Forms.Form4
+                   Dim f3 = Enter(main, StudyA)
+                   Dim f1 = App.Forms.Form1, f2 = App.Forms.Form2, f4 = App.Forms.Form4
+                   ' The last item, not the first, in every list of both steps.
+                   Dim lists = FileControls().SelectMany(Function(line) line).Where(Function(c) TypeOf c Is ComboBox AndAlso c.FindForm() IsNot f3).ToArray()
+                   Assert.Equal(30, lists.Length)
+                   For Each c As ComboBox In lists : c.SelectedIndex = c.Items.Count - 1 : Next
+                   ' But an ordinary risk of fire: no risk of fire, the last item, leaves R1 at 0.
+                   f1.ComboBox6.SelectedIndex = 4
                    Dim kept = Function() {f1.ListBox1.Text, f1.TextBox1.Text, f1.TextBox4.Text, CStr(f1.RadioButton3.Checked),
                                           CStr(f2.RadioButton2.Checked), CStr(f2.CheckBox4.Checked), CStr(f3.RadioButton5.Checked),
                                           CStr(f3.CheckBox3.Checked), CStr(f3.RadioButton17.Checked)}
-                   Dim before = kept()
+                   ' Each list's choice, with Form1's protrusion list (Yes/No in Greek, No/Yes in
+                   ' English) by its meaning; then R1..R4 after Refresh.
+                   Dim chosen = Function() lists.Select(Function(c As ComboBox) If(c Is f1.ComboBox9 AndAlso Module1.Language, 1 - c.SelectedIndex, c.SelectedIndex)).ToArray()
+                   Dim risks = Function()
+                                   f3.Button5.PerformClick()
+                                   Return {f3.LabelR1.Text, f3.LabelR2.Text, f3.LabelR3.Text, f3.LabelR4.Text}
+                               End Function
+                   Dim before = kept(), choices = chosen(), calculated = risks()
+                   Assert.NotEqual("0", calculated(0))
 
                    main.GreekToolStripMenuItem.PerformClick()
                    Assert.True(Module1.Language)
@@ -187,16 +201,25 @@ Public Class MainWindowTests
                    Assert.Equal("Παροχή ρεύματος", f2.CheckBox1.Text)
                    Assert.Equal("Ανανέωση", f3.Button5.Text)
                    Assert.Equal("Υπολογιζόμενες τιμές ρίσκων R", f4.Label213.Text)
-                   ' Form1's first three lists carry their choice over; the others are refilled empty.
-                   Assert.Equal({"Αναντικατάστατη", "Απομονωμένο πάνω σε ύψωμα", "Ημιαστικό"}, {f1.ComboBox1.Text, f1.ComboBox2.Text, f1.ComboBox3.Text})
-                   Assert.Equal(-1, f1.ComboBox4.SelectedIndex)
+                   Assert.Equal({"Αναντικατάστατη", "Απομονωμένο πάνω σε ύψωμα", "Αστικό με ψηλά κτίρια (>20m ύψος)", "Ναι", "Υψηλής τάσης με μετασχηματιστή Υψηλής/Χαμηλής"},
+                                {f1.ComboBox1.Text, f1.ComboBox2.Text, f1.ComboBox3.Text, f1.ComboBox9.Text, f2.ComboBox5.Text})
+                   Assert.Equal(choices, chosen())
                    Assert.Equal(before, kept())
+                   Assert.Equal(calculated, risks())
+
+                   ' The language already shown, once more.
+                   main.GreekToolStripMenuItem.PerformClick()
+                   Assert.Equal(choices, chosen())
+                   Assert.Equal(calculated, risks())
 
                    main.EnglishToolStripMenuItem.PerformClick()
                    Assert.False(Module1.Language)
                    Assert.Equal({"Step 1: Building parameters", "Type of structure"}, {f1.Button1.Text, f1.Label2.Text})
-                   Assert.Equal({"Irreplaceable value", "Isolated on a hilltop or a knoll", "Suburban"}, {f1.ComboBox1.Text, f1.ComboBox2.Text, f1.ComboBox3.Text})
+                   Assert.Equal({"Irreplaceable value", "Isolated on a hilltop or a knoll", "Urban with tall buildings (>20m tall)", "Yes"},
+                                {f1.ComboBox1.Text, f1.ComboBox2.Text, f1.ComboBox3.Text, f1.ComboBox9.Text})
+                   Assert.Equal(choices, chosen())
                    Assert.Equal(before, kept())
+                   Assert.Equal(calculated, risks())
                End Sub)
     End Sub
 
