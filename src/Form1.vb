@@ -16,9 +16,11 @@ Public Class Form1
         For I = 0 To UBound(StructureL)
             If StructureL(I).Name IsNot Nothing Then ListBox1.Items.Add(StructureL(I).Name)
         Next I
-        ' The commit names no service to the public, so the list holds only the choice that
-        ' means none. Its text is the same in both languages, as the file stores it as text.
+        ' No service, then the services of Table C.8. The texts are the same in both languages,
+        ' as the file stores the choice as text.
         ListBox2.Items.Add("No service to the public")
+        ListBox2.Items.Add("Gas, water, power supply")
+        ListBox2.Items.Add("TV, telecommunication lines")
     End Sub
 
     ''' <summary>
@@ -125,13 +127,13 @@ Public Class Form1
         Loss.Lt(4) = Row.iLt4
         Loss.Lf(4) = Row.iLf4
         Loss.Lo(4) = Row.iLo4
-        ' The commit gives no number for a service to the public or for an irreplaceable
-        ' heritage, so both lists give 0. No risk reads Lt(2), Lt(3) or Lo(3).
+        ' Table C.8 for the service to the public, Table C.10 (museums and galleries) for an
+        ' irreplaceable heritage; none gives 0. No risk reads Lt(2), Lt(3) or Lo(3).
         Loss.Lt(2) = 0
-        Loss.Lf(2) = Pick(ListBox2, 0)
-        Loss.Lo(2) = Pick(ListBox2, 0)
+        Loss.Lf(2) = Pick(ListBox2, 0, 0.1, 0.01)
+        Loss.Lo(2) = Pick(ListBox2, 0, 0.01, 0.001)
         Loss.Lt(3) = 0
-        Loss.Lf(3) = Pick(ComboBox1, 0, 0)
+        Loss.Lf(3) = Pick(ComboBox1, 0, 0.1)
         Loss.Lo(3) = 0
 
         ' Geometry. A protrusion counts only when the protrusion list says Yes.

@@ -50,7 +50,8 @@ Public Class Form3Tests
     ' PM = 1 - prod(1 - (ks1 ks2 ks3 ks4)^2) = 1 - (1 - 0.4^2)(1 - (0.2 x 0.4)^2).
     Private Shared ReadOnly PM As Double = 1 - (1 - 0.16) * (1 - 0.0064)
     ' L1 (x tz 0.5): LA = rt Lt = 0.01 x 0.01 x 0.5, LB = rp hz rf Lf = 1 x 1 x 0.1 x 0.1 x 0.5, LC = 0.
-    ' L4: LA = 0.01 x 0, LB = 1 x 1 x 0.1 x 0.2, LC = 0.01. L2 and L3 have no loss values.
+    ' L4: LA = 0.01 x 0, LB = 1 x 1 x 0.1 x 0.2, LC = 0.01. No service to the public and no
+    ' heritage value: L2 and L3 have no loss values.
     Private Const LA1 As Double = 0.00005, LB1 As Double = 0.005, LB4 As Double = 0.02, LC4 As Double = 0.01
 
     ''' <summary>A risk as the cells show it: x 10^6, "#0.##".</summary>
@@ -112,6 +113,61 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
+    Public Sub ServiceToThePublicAndHeritageGiveR2AndR3()
+        Ui.Run(Sub()
+                   Dim f3 = Study()
+                   Dim f1 = WindowsApplication1.My.MyProject.Forms.Form1
+                   f1.ListBox2.SelectedItem = "Gas, water, power supply"                ' Lf 0.1, Lo 0.01 (C.8)
+                   f1.ComboBox1.SelectedItem = "Irreplaceable value"                    ' Lf 0.1 (C.10)
+                   f3.Button5_Click(Nothing, Nothing)
+                   ' L2: LB = rp rf Lf = 0.1 x 0.1, LC = Lo = 0.01; R2 = RB + RC + RM + RV + RW + RZ.
+                   ' L3: LB = 0.1 x 0.1; R3 = RB + RV.
+                   Dim R2 = ND * 0.01 + ND * 0.01 + NM * PM * 0.01 + NPV * (0.01 + 0.01) + NPZ * 0.01
+                   Dim R3 = ND * 0.01 + NPV * 0.01
+                   Assert.Equal({Cell(R2), Cell(R3)}, {f3.LabelR2.Text, f3.LabelR3.Text})
+                   Assert.Equal("84.07", f3.LabelR3.Text)
+                   ' R2 above 1000E-6 is red, R3 below 100E-6 green.
+                   Assert.Equal({Red, Green}, {f3.LabelR2.ForeColor.ToArgb(), f3.LabelR3.ForeColor.ToArgb()})
+                   Dim f4 = WindowsApplication1.My.MyProject.Forms.Form4
+                   f4.Button5_Click(Nothing, Nothing)
+                   Assert.Equal({"0.1", "0.01", "0.1", Cell(R2), Cell(R3)}, {f4.Label122.Text, f4.Label116.Text, f4.Label120.Text, f4.Label253.Text, f4.Label252.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MetallicStructureShieldsBetweenItsColumnsAndLowersPMR1AndR4()
+        Ui.Run(Sub()
+                   Dim f3 = Study()
+                   Dim f1 = WindowsApplication1.My.MyProject.Forms.Form1
+                   Dim f4 = WindowsApplication1.My.MyProject.Forms.Form4
+                   ' A building with LC1 > 0, so that RM counts in R1: LC1 = Lo tz = 0.01 x 0.5;
+                   ' L4: LB = rf Lf = 0.1 x 1, LC = 0.1 (Annex 2).
+                   f1.ListBox1.SelectedItem = "Fuel station (risk of explosion)"
+                   Dim R1 = Function(p As Double) (ND + NPV) * (LA1 + LB1 + 0.005) + NM * p * 0.005 + NPZ * 0.005
+                   Dim R4 = Function(p As Double) (ND + NPV) * 0.2 + NM * p * 0.1 + NPZ * 0.1
+                   f1.ComboBox7.SelectedItem = "No"
+                   f1.TextBox11.Text = "5"
+                   f3.Button5_Click(Nothing, Nothing)
+                   Assert.Equal({Cell(R1(PM)), Cell(R4(PM))}, {f3.LabelR1.Text, f3.LabelR4.Text})
+
+                   ' Metallic, columns 5 m apart: ks1 = ks2 = 0.12 x 5 = 0.6 (B.6).
+                   f1.ComboBox7.SelectedItem = "Yes"
+                   f1.ComboBox10.SelectedItem = "No"
+                   f3.Button5_Click(Nothing, Nothing)
+                   Dim shielded = 1 - (1 - (0.36 * 0.4) ^ 2) * (1 - (0.36 * 0.08) ^ 2)
+                   Assert.Equal({Cell(R1(shielded)), Cell(R4(shielded))}, {f3.LabelR1.Text, f3.LabelR4.Text})
+                   Assert.True(R1(shielded) < R1(PM) And R4(shielded) < R4(PM))
+                   f4.Button5_Click(Nothing, Nothing)
+                   Assert.Equal({"0.6", "Probability PM = " & Format(shielded, "#0.#######")}, {f4.Label28.Text, f4.Label138.Text})
+
+                   ' A continuous metal shield: 0.0001 (B.5), whatever the columns.
+                   f1.ComboBox10.SelectedItem = "Yes"
+                   f3.Button5_Click(Nothing, Nothing)
+                   Assert.Equal({0.0001, 0.0001}, {Probability.ks1, Probability.ks2})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ClassILpsLowersR1BelowItsLimitAndTurnsItsCellGreen()
         Ui.Run(Sub()
                    Dim f3 = Study()
@@ -136,8 +192,10 @@ Public Class Form3Tests
         Ui.Run(Sub()
                    Dim f3 = Study()
                    f3.Show()
-                   ' Table B.1: 1 (no measures, still ticked) x 0.1 (warning notices) x 0.01 (insulation).
+                   ' Table B.1: 0.1 (warning notices) x 0.01 (insulation). A measure clears "No protection measures".
+                   Assert.True(f3.CheckBox1.Checked)
                    f3.CheckBox2.Checked = True
+                   Assert.False(f3.CheckBox1.Checked)
                    f3.CheckBox3.Checked = True
                    ' Table C.4: automatic installations, rp = 0.2. Setting it must not clear the LPS or SPD choice.
                    f3.RadioButton18.Checked = True
@@ -153,6 +211,12 @@ Public Class Form3Tests
                    Assert.Equal(1.0, Loss.rp)
                    Assert.True(f3.Label14.Visible)
                    Assert.True(f3.RadioButton18.Checked)
+
+                   ' "No protection measures" clears the measures again: PTA = 1.
+                   f3.CheckBox1.Checked = True
+                   f3.Button5_Click(Nothing, Nothing)
+                   Assert.False(f3.CheckBox2.Checked Or f3.CheckBox3.Checked)
+                   Assert.Equal(1.0, Probability.PTA)
                End Sub)
     End Sub
 

@@ -10,7 +10,7 @@ Public Class MainWindowTests
     ' Form2, line 5 Form3.
     Private Shared ReadOnly StudyA As String() = {
         "LRA-07|Grain store|12 Mill Road|A. Engineer",
-        "Industrial building|No service to the public|Irreplaceable value|40|Isolated on a hilltop or a knoll|Suburban|Yes|Yes|4|Marble, ceramic|Low level of panic (<100persons)|Ordinary risk of fire|Other|2000|False|False|True|False|6|12|30|20|8|7|5|9|No",
+        "Industrial building|Gas, water, power supply|Irreplaceable value|40|Isolated on a hilltop or a knoll|Suburban|Yes|Yes|4|Marble, ceramic|Low level of panic (<100persons)|Ordinary risk of fire|Other|2000|False|False|True|False|6|12|30|20|8|7|5|9|No",
         "Yes|10|5|3|Isolated|Buried|800|High Voltage with transformer HV/LV|Line shielded|Shield bonded to the same bonding bar as equipment|Shielded cable|False|True|False|False|Aerial|400|Line unshielded|Shield not bonded to the same bonding bar as equipment|Unshielded cable|Buried|300|Line shielded|Shield bonded to the same bonding bar as equipment|Unshielded cable, precaution to avoid loops|Aerial|200|Line unshielded|Shield not bonded to the same bonding bar as equipment|Unshielded cable, precaution to avoid large loops",
         "Yes|True|True|False|True",
         "False|False|False|False|True|False|False|False|False|True|False|False|False|True|True|False|False|False|False|True|False|False|True|False|1"}
@@ -18,10 +18,10 @@ Public Class MainWindowTests
     ' Other values: another choice in every list, and several measures ticked at once.
     Private Shared ReadOnly StudyB As String() = {
         "KX-2|Town hall|3 Square|B. Other",
-        "Livestock housing|No service to the public|No heritage value|25|Surrounded by higher objects or trees|Urban with tall buildings (>20m tall)|No|No|6|Asphalt, linoleum, wood|High level of panic (>1000persons)|Explosive atmoshpere occasionally|8760 hours (24 hours per day)|100|False|False|False|True|4|8|20|30|8|20|8|3|Yes",
+        "Livestock housing|TV, telecommunication lines|No heritage value|25|Surrounded by higher objects or trees|Urban with tall buildings (>20m tall)|No|No|6|Asphalt, linoleum, wood|High level of panic (>1000persons)|Explosive atmoshpere occasionally|8760 hours (24 hours per day)|100|False|False|False|True|4|8|20|30|8|20|8|3|Yes",
         "No|12|6|4|Surrounded by higher objects or trees|Aerial|1000|Low Voltage|Lightning protective cable or wiring in protective ducts, metallic conduit or tubes|Shield not bonded to the same bonding bar as equipment|Unshielded cable|True|False|False|False|Buried cables running entrirely within a meshed earth termination|900|Line shielded|Shield bonded to the same bonding bar as equipment|Shielded cable|Aerial|800|Lightning protective cable or wiring in protective ducts, metallic conduit or tubes|Shield not bonded to the same bonding bar as equipment|Unshielded cable|Buried|700|Line shielded|Shield bonded to the same bonding bar as equipment|Shielded cable",
         "Yes|True|False|True|True",
-        "False|False|False|False|False|False|True|False|False|False|False|True|True|False|False|True|False|True|False|False|True|False|False|True|2"}
+        "False|False|False|False|False|False|True|False|False|False|False|True|False|False|False|True|False|True|False|False|True|False|False|True|2"}
 
     ''' <summary>
     ''' The controls behind each line of the file, in the order Save writes them
@@ -122,7 +122,8 @@ Public Class MainWindowTests
                    Dim f3 = Enter(main, StudyA)
                    f3.Button5.PerformClick()
                    Dim risks = {f3.LabelR1.Text, f3.LabelR2.Text, f3.LabelR3.Text, f3.LabelR4.Text}
-                   Assert.NotEqual("0", risks(0))
+                   ' R2 and R3 too, from the service to the public and the heritage, which Open must bring back.
+                   Assert.DoesNotContain("0", risks)
                    Dim file = NewFile(".lmk")
                    Dim answer As New FileDialogAnswer(file)
                    main.SaveToolStripMenuItem.PerformClick()

@@ -9,8 +9,10 @@ Public Class ReportTests
     ''' A study typed in as a user does: File > New, Form5's code and name, OK into step 1, then
     ''' steps 2 and 3 and Refresh. An office building 30 x 20 x 10 m, isolated (Cd 1), rural (Ce 1),
     ''' Td 40, concrete ground (rt 0.01), no special hazard (hz 1), ordinary fire risk (rf 0.01),
-    ''' people 8760 h; one aerial LV power line of 1000 m, unshielded, 4 kV, unshielded wiring;
-    ''' LPS class III (PB 0.1), nothing else in step 3.
+    ''' people 8760 h; a gas, water or power supply to the public, an irreplaceable heritage, a
+    ''' metallic structure with steel columns 5 m apart (ks1 = ks2 = 0.6); one aerial LV power line
+    ''' of 1000 m, unshielded, 4 kV, unshielded wiring; LPS class III (PB 0.1), nothing else in
+    ''' step 3.
     ''' </summary>
     Private Shared Function EnterStudy() As MDIParent1
         Dim main = Ui.MainWindow()
@@ -32,6 +34,9 @@ Public Class ReportTests
         f1.ComboBox6.SelectedItem = "Ordinary risk of fire"
         f1.ComboBox8.SelectedItem = "8760 hours (24 hours per day)"
         f1.ListBox1.Text = "Office building"
+        f1.ListBox2.Text = "Gas, water, power supply"
+        f1.ComboBox1.SelectedItem = "Irreplaceable value"
+        f1.ComboBox7.SelectedItem = "Yes" : f1.ComboBox10.SelectedItem = "No" : f1.TextBox11.Text = "5"
         f1.Button2.PerformClick()
         Dim f2 = WindowsApplication1.My.MyProject.Forms.Form2
         f2.ComboBox1.Text = "No"
@@ -102,19 +107,29 @@ Public Class ReportTests
                    Dim NM = 0.1 * 40 * (50000 + 250000 * Math.PI) * 0.000001
                    ' Line: NL = 0.1 Td 40 LL Ce Ct Ci 1E-6 = 0.16; NI = 0.1 Td 4000 LL 1E-6 = 16.
                    ' PU = PV = PTU PSPD PLD CLD = 1; PZ = PLI CLI = 0.16 (B.9, 4 kV);
-                   ' PM = (ks3 ks4)^2 = (1/4)^2; PC = 1.
+                   ' PM = (ks1 ks2 ks3 ks4)^2 = (0.36/4)^2; PC = 1.
                    ' L1: LA = rt Lt = 1E-4, LB = rp hz rf Lf = 0.01 x 0.1 = 1E-3, LC = 0.
                    ' R1 = RA + RB + RU + RV = ND PB (LA + LB) + NL (LA + LB).
                    Dim R1 = ND * 0.1 * 0.0011 + 0.16 * 0.0011
                    ' L4: LA = 0, LB = 0.01 x 0.2 = 2E-3, LC = Lo = 0.01.
                    ' R4 = RB + RC + RM + RV + RW + RZ.
-                   Dim R4 = ND * 0.1 * 0.002 + ND * 0.01 + NM * 0.0625 * 0.01 + 0.16 * 0.002 + 0.16 * 0.01 + 16 * 0.16 * 0.01
+                   Dim R4 = ND * 0.1 * 0.002 + ND * 0.01 + NM * 0.0081 * 0.01 + 0.16 * 0.002 + 0.16 * 0.01 + 16 * 0.16 * 0.01
+                   ' L2: LB = rp rf Lf = 0.01 x 0.1, LC = Lo = 0.01, as R4 with its other LB.
+                   ' L3: LB = 0.01 x 0.1; R3 = RB + RV.
+                   Dim R2 = ND * 0.1 * 0.001 + ND * 0.01 + NM * 0.0081 * 0.01 + 0.16 * 0.001 + 0.16 * 0.01 + 16 * 0.16 * 0.01
+                   Dim R3 = ND * 0.1 * 0.001 + 0.16 * 0.001
                    ' Schedule 1 (page 1 of the report) prints one decimal, the risk table two.
                    Dim final = PageText(file, 2)
                    Assert.Contains("L1: Loss of human life 10 " & Format(R1 * 1000000.0, "#0.#"), final)
-                   Assert.Contains("L2: Loss of service to the public 1000 0", final)
+                   Assert.Contains("L2: Loss of service to the public 1000 " & Format(R2 * 1000000.0, "#0.#"), final)
+                   Assert.Contains("L3: Loss of cultural heritage 100 " & Format(R3 * 1000000.0, "#0.#"), final)
                    Assert.Contains("L4: Economic loss 1000 " & Format(R4 * 1000000.0, "#0.#"), final)
-                   Assert.Contains(String.Join(" ", "Total R", Format(R1 * 1000000.0, "#0.##"), 0, 0, Format(R4 * 1000000.0, "#0.##")), PageText(file, 11))
+                   Assert.Contains(String.Join(" ", "Total R", Format(R1 * 1000000.0, "#0.##"), Format(R2 * 1000000.0, "#0.##"), Format(R3 * 1000000.0, "#0.##"), Format(R4 * 1000000.0, "#0.##")), PageText(file, 11))
+
+                   ' The losses of L2 and L3 and the metallic structure's shields, as printed.
+                   Assert.Contains("Lf 0.1 L2: Loss of service Annex 2 D3: due to failure of internal systems Lo 0.01 L3: Cultural heritage loss D2: due to physical damage Lf 0.1", PageText(file, 8))
+                   Assert.Contains("k s1 0.6 Equation (B.6)", PageText(file, 3))
+                   Assert.Contains("k s2 0.6 Equation (B.6)", PageText(file, 7))
 
                    ' The power line is connected: its table is printed, the telecom line is not.
                    Dim services = PageText(file, 4)
