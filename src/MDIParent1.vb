@@ -48,6 +48,7 @@ Partial Public Class MDIParent1
             Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(strFilePath)
                 MyReader.TextFieldType = FieldType.Delimited
                 MyReader.SetDelimiters("|")
+                MyReader.HasFieldsEnclosedInQuotes = False
                 Dim field As String
                 Dim fielder As String()
 

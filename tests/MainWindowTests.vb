@@ -7,9 +7,9 @@ Imports App = WindowsApplication1.My.MyProject
 Public Class MainWindowTests
 
     ' A study as the five lines of its file: line 1 the study (Form5), line 2 Form1, lines 3 and 4
-    ' Form2, line 5 Form3.
+    ' Form2, line 5 Form3. Its name and address begin with a quote, as typed.
     Private Shared ReadOnly StudyA As String() = {
-        "LRA-07|Grain store|12 Mill Road|A. Engineer",
+        "LRA-07|""Aegli"" Hotel|""Villa Rosa""|A. Engineer",
         "Industrial building|Gas, water, power supply|Irreplaceable value|40|Isolated on a hilltop or a knoll|Suburban|Yes|Yes|4|Marble, ceramic|Low level of panic (<100persons)|Ordinary risk of fire|Other|2000|False|False|True|False|6|12|30|20|8|7|5|9|No",
         "Yes|10|5|3|Isolated|Buried|800|High Voltage with transformer HV/LV|Line shielded|Shield bonded to the same bonding bar as equipment|Shielded cable|False|True|False|False|Aerial|400|Line unshielded|Shield not bonded to the same bonding bar as equipment|Unshielded cable|Buried|300|Line shielded|Shield bonded to the same bonding bar as equipment|Unshielded cable, precaution to avoid loops|Aerial|200|Line unshielded|Shield not bonded to the same bonding bar as equipment|Unshielded cable, precaution to avoid large loops",
         "Yes|True|True|False|True",
@@ -144,7 +144,7 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub OpenReadsAHandWrittenFileAndSkipsAMalformedLine()
+    Public Sub OpenReadsAHandWrittenFile()
         Ui.Run(Sub()
                    Restart()
                    Dim main = Shown()
@@ -154,19 +154,6 @@ Public Class MainWindowTests
                    Assert.Equal(StudyB, Screens())
                    Assert.Equal({"KX-2", "Town hall", "3 Square", "B. Other"},
                                 {StructureBuilding.Code, StructureBuilding.Name, StructureBuilding.Address, StructureBuilding.EngineerName})
-
-                   ' An unclosed quote spoils line 5: the code says so and reads on without it, so
-                   ' Form3 gets no value (False, and an empty list).
-                   Dim spoiled = StudyB.ToArray()
-                   spoiled(4) = """False""x" & spoiled(4).Substring(5)
-                   IO.File.WriteAllLines(file, spoiled)
-                   Dim message As New MessageAnswer()
-                   Open(main, file)
-                   Assert.StartsWith("Line ", message.Text)
-                   Assert.EndsWith(" is invalid.  Skipping", message.Text)
-                   Dim read = Screens()
-                   Assert.Equal(StudyB.Take(4), read.Take(4))
-                   Assert.Equal(String.Join("|", Enumerable.Repeat("False", 24)) & "|", read(4))
                End Sub)
     End Sub
 
@@ -336,19 +323,4 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
-End Class
-
-''' <summary>
-''' Answers the next message box with its button, as a user would, and keeps its text. Under
-''' Mono the box is a form of its own that draws its text from a private field.
-''' </summary>
-Friend Class MessageAnswer
-    Inherits DialogAnswer
-    Public Text As String
-
-    Protected Overrides Function Fill(f As Form) As Button
-        If f.GetType().Name <> "MessageBoxForm" Then Return Nothing
-        Text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
-        Return f.Controls.OfType(Of Button)().First()
-    End Function
 End Class
