@@ -5,6 +5,19 @@ Partial Public Class MDIParent1
     Private a As Integer
 
     ''' <summary>
+    ''' The lists that both language items relabel and that keep their choice by position, as both
+    ''' languages list their items in the same order: Form1's ComboBox4 to ComboBox10 but for
+    ''' ComboBox9, and all of Form2's.
+    ''' </summary>
+    Private Function ListsKeptByPosition() As ComboBox()
+        Return {Form1.ComboBox4, Form1.ComboBox5, Form1.ComboBox6, Form1.ComboBox7, Form1.ComboBox8,
+            Form1.ComboBox10, Form2.ComboBox1, Form2.ComboBox2, Form2.ComboBox3, Form2.ComboBox4, Form2.ComboBox5,
+            Form2.ComboBox6, Form2.ComboBox7, Form2.ComboBox8, Form2.ComboBox9, Form2.ComboBox10, Form2.ComboBox11,
+            Form2.ComboBox12, Form2.ComboBox13, Form2.ComboBox14, Form2.ComboBox15, Form2.ComboBox16, Form2.ComboBox19,
+            Form2.ComboBox20, Form2.ComboBox21, Form2.ComboBox22}
+    End Function
+
+    ''' <summary>
     ''' Switches all four wizard screens to English in one pass: buttons, labels and group captions
     ''' get English text and each selection list is rebuilt with English items. Form1's ComboBox1
     ''' to ComboBox3 and ComboBox9 carry the earlier choice over by caption; every other list keeps
@@ -17,11 +30,7 @@ Partial Public Class MDIParent1
         Module1.Language = False
         ' The lists that keep their choice by position, read before they are cleared and set
         ' again once both forms are rebuilt.
-        Dim Lists() As ComboBox = {Form1.ComboBox4, Form1.ComboBox5, Form1.ComboBox6, Form1.ComboBox7, Form1.ComboBox8,
-            Form1.ComboBox10, Form2.ComboBox1, Form2.ComboBox2, Form2.ComboBox3, Form2.ComboBox4, Form2.ComboBox5,
-            Form2.ComboBox6, Form2.ComboBox7, Form2.ComboBox8, Form2.ComboBox9, Form2.ComboBox10, Form2.ComboBox11,
-            Form2.ComboBox12, Form2.ComboBox13, Form2.ComboBox14, Form2.ComboBox15, Form2.ComboBox16, Form2.ComboBox19,
-            Form2.ComboBox20, Form2.ComboBox21, Form2.ComboBox22}
+        Dim Lists() As ComboBox = ListsKeptByPosition()
         Dim Chosen(UBound(Lists)) As Integer
         For i As Integer = 0 To UBound(Lists)
             Chosen(i) = Lists(i).FindStringExact(Lists(i).Text)
