@@ -3,7 +3,8 @@ Imports System.IO
 
 Public Class ReportTests
 
-    Private Shared ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "report-tests")
+    ' A folder of this run's own: another run of the tests on the machine writes its own reports.
+    Private Shared ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "report-tests-" & Guid.NewGuid().ToString("N"))
 
     ''' <summary>
     ''' A study typed in as a user does: File > New, Form5's code and name, OK into step 1, then
