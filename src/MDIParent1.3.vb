@@ -18,11 +18,7 @@ Partial Public Class MDIParent1
 
         ' The lists that keep their choice by position, read before they are cleared and set
         ' again once both forms are rebuilt.
-        Dim Lists() As ComboBox = ListsKeptByPosition()
-        Dim Chosen(UBound(Lists)) As Integer
-        For i As Integer = 0 To UBound(Lists)
-            Chosen(i) = Lists(i).FindStringExact(Lists(i).Text)
-        Next
+        Dim Chosen As Dictionary(Of ComboBox, Integer) = ChoicesKeptByPosition()
 
         ' Form1 to Form4 are Visual Basic default form instances. Referencing one creates it if it
         ' does not exist yet, so all four steps are relabelled even if the user has not opened
@@ -378,8 +374,8 @@ Partial Public Class MDIParent1
             .ComboBox22.Items.Add("Μονωμένα καλώδια")
         End With
 
-        For i As Integer = 0 To UBound(Lists)
-            Lists(i).SelectedIndex = Chosen(i)
+        For Each list As KeyValuePair(Of ComboBox, Integer) In Chosen
+            list.Key.SelectedIndex = list.Value
         Next
 
         ' Every change on Form3 is a caption. The chosen protection level, SPD level and measures

@@ -7,14 +7,14 @@ Partial Public Class MDIParent1
     ''' <summary>
     ''' The lists that both language items relabel and that keep their choice by position, as both
     ''' languages list their items in the same order: Form1's ComboBox4 to ComboBox10 but for
-    ''' ComboBox9, and all of Form2's.
+    ''' ComboBox9, and all of Form2's; each with the position chosen in it, read as Form2 reads it.
     ''' </summary>
-    Private Function ListsKeptByPosition() As ComboBox()
-        Return {Form1.ComboBox4, Form1.ComboBox5, Form1.ComboBox6, Form1.ComboBox7, Form1.ComboBox8,
+    Private Function ChoicesKeptByPosition() As Dictionary(Of ComboBox, Integer)
+        Return New ComboBox() {Form1.ComboBox4, Form1.ComboBox5, Form1.ComboBox6, Form1.ComboBox7, Form1.ComboBox8,
             Form1.ComboBox10, Form2.ComboBox1, Form2.ComboBox2, Form2.ComboBox3, Form2.ComboBox4, Form2.ComboBox5,
             Form2.ComboBox6, Form2.ComboBox7, Form2.ComboBox8, Form2.ComboBox9, Form2.ComboBox10, Form2.ComboBox11,
             Form2.ComboBox12, Form2.ComboBox13, Form2.ComboBox14, Form2.ComboBox15, Form2.ComboBox16, Form2.ComboBox19,
-            Form2.ComboBox20, Form2.ComboBox21, Form2.ComboBox22}
+            Form2.ComboBox20, Form2.ComboBox21, Form2.ComboBox22}.ToDictionary(Function(list) list, Function(list) list.FindStringExact(list.Text))
     End Function
 
     ''' <summary>
@@ -30,11 +30,7 @@ Partial Public Class MDIParent1
         Module1.Language = False
         ' The lists that keep their choice by position, read before they are cleared and set
         ' again once both forms are rebuilt.
-        Dim Lists() As ComboBox = ListsKeptByPosition()
-        Dim Chosen(UBound(Lists)) As Integer
-        For i As Integer = 0 To UBound(Lists)
-            Chosen(i) = Lists(i).FindStringExact(Lists(i).Text)
-        Next
+        Dim Chosen As Dictionary(Of ComboBox, Integer) = ChoicesKeptByPosition()
         ' Form1 to Form4 are the VB default form instances, so only those instances are relabeled;
         ' a form opened with New would keep its old text.
         With Form1
@@ -397,8 +393,8 @@ Partial Public Class MDIParent1
             .ComboBox22.Items.Add("Shielded cable")
         End With
 
-        For i As Integer = 0 To UBound(Lists)
-            Lists(i).SelectedIndex = Chosen(i)
+        For Each list As KeyValuePair(Of ComboBox, Integer) In Chosen
+            list.Key.SelectedIndex = list.Value
         Next
 
         ' Form3 holds the protection measures the user picks, grouped as the five numbered methods
