@@ -378,7 +378,7 @@ Module Module1
                 Loss.LC(I) = Loss.Lo(I) * Loss.HoursPeople / 8760
             ElseIf I = 4 Then
                 Loss.LA(I) = Loss.rt * Loss.Lt(I)
-                Loss.LB(I) = Loss.rp * Loss.hz * Loss.rf * Loss.Lf(I)
+                Loss.LB(I) = Loss.rp * Loss.rf * Loss.Lf(I)
                 Loss.LC(I) = Loss.Lo(I)
             Else
                 Loss.LA(I) = Loss.rt * Loss.Lt(I)

@@ -113,6 +113,18 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
+    Public Sub ASpecialHazardRaisesTheLossOfHumanLifeAlone()
+        Ui.Run(Sub()
+                   Dim f3 = Study()
+                   WindowsApplication1.My.MyProject.Forms.Form1.ComboBox5.SelectedItem = "High level of panic (>1000persons)"   ' hz = 10 (C.6)
+                   f3.Button5_Click(Nothing, Nothing)
+                   ' LB of L1 is 10 times larger; LB of L4, an economic loss, takes no hz.
+                   Assert.Equal({Cell(ND * 10 * LB1), Cell(NPV * 10 * LB1), Cell(ND * LB4), Cell(NPV * LB4)},
+                                {f3.LabelRB1.Text, f3.LabelRV1.Text, f3.LabelRB4.Text, f3.LabelRV4.Text})
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ServiceToThePublicAndHeritageGiveR2AndR3()
         Ui.Run(Sub()
                    Dim f3 = Study()
