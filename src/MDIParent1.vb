@@ -68,109 +68,120 @@ Partial Public Class MDIParent1
                         ' A skipped line adds no fields, so every later value lands at a lower
                         ' index than it was written at.
                         MsgBox("Line " & ex.Message & " is invalid.  Skipping")
+                    Catch ex As IndexOutOfRangeException
+                        ' More fields than fields() holds: not a study file, and nothing is changed.
+                        MsgBox("File " & strFilePath & " is not a study file.")
+                        Exit Sub
                     End Try
 
                 End While
             End Using
 
-            ' Fields 4 and 5 are skipped here and applied to Form1's list boxes after it is shown.
-            Form5.TextBox1.Text = fields(0) 'Study nr
-            Form5.TextBox2.Text = fields(1)   'Date
-            Form5.TextBox3.Text = fields(2) 'Time
-            Form5.TextBox4.Text = fields(3) 'UserName
+            Try
+                ' Fields 4 and 5 are skipped here and applied to Form1's list boxes after it is shown.
+                Form5.TextBox1.Text = fields(0) 'Study nr
+                Form5.TextBox2.Text = fields(1)   'Date
+                Form5.TextBox3.Text = fields(2) 'Time
+                Form5.TextBox4.Text = fields(3) 'UserName
 
-            ' Form1's combo boxes select by matching list item, while Form2's combo boxes below
-            ' take the text as is.
-            Form1.ComboBox1.SelectedItem = fields(6)
-            Form1.TextBox1.Text = fields(7)
-            Form1.ComboBox2.SelectedItem = fields(8)
-            Form1.ComboBox3.SelectedItem = fields(9)
-            Form1.ComboBox9.SelectedItem = fields(10)
-            Form1.ComboBox10.SelectedItem = fields(11)
-            Form1.TextBox11.Text = fields(12)
-            Form1.ComboBox4.SelectedItem = fields(13)
-            Form1.ComboBox5.SelectedItem = fields(14)
-            Form1.ComboBox6.SelectedItem = fields(15)
-            Form1.ComboBox8.SelectedItem = fields(16)
-            Form1.TextBox10.Text = fields(17)
-            ' Checked takes an implicit conversion to Boolean, so these fields must hold True,
-            ' False, a number or nothing.
-            Form1.RadioButton1.Checked = fields(18)
-            Form1.RadioButton2.Checked = fields(19)
-            Form1.RadioButton3.Checked = fields(20)
-            Form1.RadioButton4.Checked = fields(21)
-            Form1.TextBox2.Text = fields(22)
-            Form1.TextBox3.Text = fields(23)
-            Form1.TextBox4.Text = fields(24)
-            Form1.TextBox5.Text = fields(25)
-            Form1.TextBox6.Text = fields(26)
-            Form1.TextBox7.Text = fields(27)
-            Form1.TextBox8.Text = fields(28)
-            Form1.TextBox9.Text = fields(29)
-            Form1.ComboBox7.SelectedItem = fields(30)
+                ' Form1's combo boxes select by matching list item, while Form2's combo boxes below
+                ' take the text as is.
+                Form1.ComboBox1.SelectedItem = fields(6)
+                Form1.TextBox1.Text = fields(7)
+                Form1.ComboBox2.SelectedItem = fields(8)
+                Form1.ComboBox3.SelectedItem = fields(9)
+                Form1.ComboBox9.SelectedItem = fields(10)
+                Form1.ComboBox10.SelectedItem = fields(11)
+                Form1.TextBox11.Text = fields(12)
+                Form1.ComboBox4.SelectedItem = fields(13)
+                Form1.ComboBox5.SelectedItem = fields(14)
+                Form1.ComboBox6.SelectedItem = fields(15)
+                Form1.ComboBox8.SelectedItem = fields(16)
+                Form1.TextBox10.Text = fields(17)
+                ' Checked takes an implicit conversion to Boolean, so these fields must hold True,
+                ' False, a number or nothing.
+                Form1.RadioButton1.Checked = fields(18)
+                Form1.RadioButton2.Checked = fields(19)
+                Form1.RadioButton3.Checked = fields(20)
+                Form1.RadioButton4.Checked = fields(21)
+                Form1.TextBox2.Text = fields(22)
+                Form1.TextBox3.Text = fields(23)
+                Form1.TextBox4.Text = fields(24)
+                Form1.TextBox5.Text = fields(25)
+                Form1.TextBox6.Text = fields(26)
+                Form1.TextBox7.Text = fields(27)
+                Form1.TextBox8.Text = fields(28)
+                Form1.TextBox9.Text = fields(29)
+                Form1.ComboBox7.SelectedItem = fields(30)
 
-            ' Form2 and Form3 are filled through their default instances without being shown here.
-            Form2.ComboBox2.Text = fields(31)
-            Form2.TextBox1.Text = fields(32)
-            Form2.TextBox2.Text = fields(33)
-            Form2.TextBox3.Text = fields(34)
-            Form2.ComboBox3.Text = fields(35)
-            Form2.ComboBox4.Text = fields(36)
-            Form2.TextBox4.Text = fields(37)
-            Form2.ComboBox5.Text = fields(38)
-            Form2.ComboBox6.Text = fields(39)
-            Form2.ComboBox7.Text = fields(40)
-            Form2.ComboBox8.Text = fields(41)
-            Form2.RadioButton1.Checked = fields(42)
-            Form2.RadioButton2.Checked = fields(43)
-            Form2.RadioButton3.Checked = fields(44)
-            Form2.RadioButton4.Checked = fields(45)
-            Form2.ComboBox9.Text = fields(46)
-            Form2.TextBox5.Text = fields(47)
-            Form2.ComboBox10.Text = fields(48)
-            Form2.ComboBox11.Text = fields(49)
-            Form2.ComboBox12.Text = fields(50)
-            Form2.ComboBox13.Text = fields(51)
-            Form2.TextBox6.Text = fields(52)
-            Form2.ComboBox14.Text = fields(53)
-            Form2.ComboBox15.Text = fields(54)
-            Form2.ComboBox16.Text = fields(55)
-            Form2.ComboBox19.Text = fields(56)
-            Form2.TextBox10.Text = fields(57)
-            Form2.ComboBox20.Text = fields(58)
-            Form2.ComboBox21.Text = fields(59)
-            Form2.ComboBox22.Text = fields(60)
-            Form2.ComboBox1.Text = fields(61)
-            Form2.CheckBox1.Checked = fields(62)
-            Form2.CheckBox2.Checked = fields(63)
-            Form2.CheckBox3.Checked = fields(64)
-            Form2.CheckBox4.Checked = fields(65)
+                ' Form2 and Form3 are filled through their default instances without being shown here.
+                Form2.ComboBox2.Text = fields(31)
+                Form2.TextBox1.Text = fields(32)
+                Form2.TextBox2.Text = fields(33)
+                Form2.TextBox3.Text = fields(34)
+                Form2.ComboBox3.Text = fields(35)
+                Form2.ComboBox4.Text = fields(36)
+                Form2.TextBox4.Text = fields(37)
+                Form2.ComboBox5.Text = fields(38)
+                Form2.ComboBox6.Text = fields(39)
+                Form2.ComboBox7.Text = fields(40)
+                Form2.ComboBox8.Text = fields(41)
+                Form2.RadioButton1.Checked = fields(42)
+                Form2.RadioButton2.Checked = fields(43)
+                Form2.RadioButton3.Checked = fields(44)
+                Form2.RadioButton4.Checked = fields(45)
+                Form2.ComboBox9.Text = fields(46)
+                Form2.TextBox5.Text = fields(47)
+                Form2.ComboBox10.Text = fields(48)
+                Form2.ComboBox11.Text = fields(49)
+                Form2.ComboBox12.Text = fields(50)
+                Form2.ComboBox13.Text = fields(51)
+                Form2.TextBox6.Text = fields(52)
+                Form2.ComboBox14.Text = fields(53)
+                Form2.ComboBox15.Text = fields(54)
+                Form2.ComboBox16.Text = fields(55)
+                Form2.ComboBox19.Text = fields(56)
+                Form2.TextBox10.Text = fields(57)
+                Form2.ComboBox20.Text = fields(58)
+                Form2.ComboBox21.Text = fields(59)
+                Form2.ComboBox22.Text = fields(60)
+                Form2.ComboBox1.Text = fields(61)
+                Form2.CheckBox1.Checked = fields(62)
+                Form2.CheckBox2.Checked = fields(63)
+                Form2.CheckBox3.Checked = fields(64)
+                Form2.CheckBox4.Checked = fields(65)
 
-            Form3.RadioButton1.Checked = fields(66)
-            Form3.RadioButton2.Checked = fields(67)
-            Form3.RadioButton3.Checked = fields(68)
-            Form3.RadioButton4.Checked = fields(69)
-            Form3.RadioButton5.Checked = fields(70)
-            Form3.RadioButton6.Checked = fields(71)
-            Form3.RadioButton7.Checked = fields(72)
-            Form3.RadioButton8.Checked = fields(73)
-            Form3.RadioButton9.Checked = fields(74)
-            Form3.RadioButton10.Checked = fields(75)
-            Form3.RadioButton11.Checked = fields(76)
-            Form3.RadioButton12.Checked = fields(77)
-            Form3.CheckBox1.Checked = fields(78)
-            Form3.CheckBox2.Checked = fields(79)
-            Form3.CheckBox3.Checked = fields(80)
-            Form3.CheckBox4.Checked = fields(81)
-            Form3.CheckBox5.Checked = fields(82)
-            Form3.CheckBox6.Checked = fields(83)
-            Form3.RadioButton13.Checked = fields(84)
-            Form3.RadioButton14.Checked = fields(85)
-            Form3.RadioButton15.Checked = fields(86)
-            Form3.RadioButton16.Checked = fields(87)
-            Form3.RadioButton17.Checked = fields(88)
-            Form3.RadioButton18.Checked = fields(89)
-            Form3.ComboBox1.Text = fields(90)
+                Form3.RadioButton1.Checked = fields(66)
+                Form3.RadioButton2.Checked = fields(67)
+                Form3.RadioButton3.Checked = fields(68)
+                Form3.RadioButton4.Checked = fields(69)
+                Form3.RadioButton5.Checked = fields(70)
+                Form3.RadioButton6.Checked = fields(71)
+                Form3.RadioButton7.Checked = fields(72)
+                Form3.RadioButton8.Checked = fields(73)
+                Form3.RadioButton9.Checked = fields(74)
+                Form3.RadioButton10.Checked = fields(75)
+                Form3.RadioButton11.Checked = fields(76)
+                Form3.RadioButton12.Checked = fields(77)
+                Form3.CheckBox1.Checked = fields(78)
+                Form3.CheckBox2.Checked = fields(79)
+                Form3.CheckBox3.Checked = fields(80)
+                Form3.CheckBox4.Checked = fields(81)
+                Form3.CheckBox5.Checked = fields(82)
+                Form3.CheckBox6.Checked = fields(83)
+                Form3.RadioButton13.Checked = fields(84)
+                Form3.RadioButton14.Checked = fields(85)
+                Form3.RadioButton15.Checked = fields(86)
+                Form3.RadioButton16.Checked = fields(87)
+                Form3.RadioButton17.Checked = fields(88)
+                Form3.RadioButton18.Checked = fields(89)
+                Form3.ComboBox1.Text = fields(90)
+            Catch ex As InvalidCastException
+                ' A check field that holds other text: not a study file. The screens are left
+                ' as far as they were filled, and are not shown or recalculated.
+                MsgBox("File " & strFilePath & " is not a study file: " & ex.Message)
+                Exit Sub
+            End Try
 
             ' Makes Form1 a child window of this form, unlike Form5 in ShowNewForm.
             Form1.MdiParent = Me

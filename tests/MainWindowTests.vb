@@ -158,6 +158,30 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub OpenTellsOfAFileThatIsNoStudyAndShowsNoSteps()
+        Ui.Run(Sub()
+                   Restart()
+                   Dim main = Shown()
+                   Dim file = NewFile(".txt")
+                   ' More fields than a study has: nothing is read into the screens.
+                   IO.File.WriteAllText(file, String.Join("|", Enumerable.Repeat("x", 120)))
+                   Dim before = Screens()
+                   Dim message As New MessageAnswer()
+                   Open(main, file)
+                   Assert.Equal("File " & file & " is not a study file.", message.Text)
+                   Assert.Equal(before, Screens())
+                   ' Text where a study has a tick: the steps are not shown.
+                   Dim spoiled = StudyB.ToArray()
+                   spoiled(4) = "Yes" & spoiled(4).Substring(5)
+                   IO.File.WriteAllLines(file, spoiled)
+                   message = New MessageAnswer()
+                   Open(main, file)
+                   Assert.StartsWith("File " & file & " is not a study file: ", message.Text)
+                   Assert.False(App.Forms.Form1.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub GreekAndBackToEnglishRelabelTheStepsAndKeepTheirChoices()
         Ui.Run(Sub()
                    Restart()
@@ -323,4 +347,19 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+End Class
+
+''' <summary>
+''' Answers the next message box with its button, as a user would, and keeps its text. Under
+''' Mono the box is a form of its own that draws its text from a private field.
+''' </summary>
+Friend Class MessageAnswer
+    Inherits DialogAnswer
+    Public Text As String
+
+    Protected Overrides Function Fill(f As Form) As Button
+        If f.GetType().Name <> "MessageBoxForm" Then Return Nothing
+        Text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)
+        Return f.Controls.OfType(Of Button)().First()
+    End Function
 End Class
