@@ -152,8 +152,8 @@ Public Class Form2
                 ServiceStructure(I).Cd = 0
             End If
 
-            ' Table B.4. A shielded line not bonded keeps CLI = 0.3 only when buried; the aerial
-            ' row prints 0. Lightning protective cable or conduit gives 0 and 0.
+            ' Table B.4. A shielded line not bonded gives CLI = 0.3 when buried and 0.1 when
+            ' aerial. Lightning protective cable or conduit gives 0 and 0.
             s = Choice(Shielding(I))
             b = Choice(Bonding(I))
             Select Case s
@@ -162,7 +162,7 @@ Public Class Form2
                     Probability.CLI(I) = 1
                 Case 1
                     Probability.CLD(I) = 1
-                    If b = 0 AndAlso Choice(Installation(I)) > 0 Then Probability.CLI(I) = 0.3 Else Probability.CLI(I) = 0
+                    If b = 0 Then Probability.CLI(I) = Factor(Installation(I), 0.1, 0.3, 0.3) Else Probability.CLI(I) = 0
                 Case Else
                     Probability.CLD(I) = 0
                     Probability.CLI(I) = 0

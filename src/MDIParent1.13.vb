@@ -243,8 +243,8 @@ Partial Public Class MDIParent1
 
             .DrawText(60, 140 - 4, "Symbol", "Fnt3", 10, pdfTextAlign.pdfCenter)
             .DrawText(85, 140 - 4, "Result", "Fnt3", 10, pdfTextAlign.pdfCenter)
-            .DrawText(85, 140 - 10, "m", "Fnt2", 9, pdfTextAlign.pdfCenter)
-            .DrawText(88, 140 - 9, "2", "Fnt2", 8, pdfTextAlign.pdfCenter)
+            .DrawText(84, 140 - 10, "year", "Fnt2", 9, pdfTextAlign.pdfCenter)
+            .DrawText(89, 140 - 9, "-1", "Fnt2", 8, pdfTextAlign.pdfCenter)
             .DrawMultilineText(115, 140 - 4, 30, 20, "Equation reference", "Fnt3", 10, pdfTextAlign.pdfCenter)
             .DrawText(132, 140 - 4, "Equation", "Fnt3", 10, pdfTextAlign.pdfAlignLeft)
             .DrawText(22, 140 - 12 - 7, "Structure", "Fnt2", 10, pdfTextAlign.pdfAlignLeft)

@@ -114,7 +114,7 @@ Partial Public Class MDIParent1
             .DrawText(92, 225, "Shield not bonded to the same bonding", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             .DrawText(92, 219, "bar as equipment", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             .DrawText(170, 222, "1", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
-            .DrawText(190, 222, "0", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
+            .DrawText(190, 222, "0.1", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
 
 
             .DrawText(22, 210, "Shielded buried line (power or TLC)", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)

@@ -90,7 +90,7 @@ Partial Public Class MDIParent1
             .DrawText(185, 186, "0.2", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfCenter)
 
             'Annex C.5
-            .DrawText(20, 170, "Table C.5: Reduction factor r   as a function of the type of surface of soil or floor", "Fnt4", 11, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
+            .DrawText(20, 170, "Table C.5: Reduction factor r   as a function of risk of fire or explosion of structure", "Fnt4", 11, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             .DrawText(70, 169, "f", "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             .Rectangle(20, 117, 180, 48, clsPDFCreator.pdfPathOptions.Stroked)
             .MoveTo(90, 165)

@@ -53,6 +53,10 @@ Public Class Form2Tests
                    Assert.Equal(New Double() {200, 1, 1, 0.5, 0, 0, 0, 0, 0, 0, 0.9, 0.08, 4, 0.25, 0.01}, Line(2))
                    ' Data2 not ticked: the zero set, whatever its controls hold.
                    Assert.Equal(New Double(14) {}, Line(3))
+                   ' The telecom line aerial: A.2 Ci 1, B.4 shielded aerial not bonded 1/0.1.
+                   f.ComboBox9.Text = "Aerial"
+                   f.StoreInputs()
+                   Assert.Equal({1, 1, 0.1}, {ServiceStructure(1).Ci, Probability.CLD(1), Probability.CLI(1)})
                End Sub)
     End Sub
 

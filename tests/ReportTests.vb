@@ -131,6 +131,9 @@ Public Class ReportTests
                    Assert.Contains("Lf 0.1 L2: Loss of service Annex 2 D3: due to failure of internal systems Lo 0.01 L3: Cultural heritage loss D2: due to physical damage Lf 0.1", PageText(file, 8))
                    Assert.Contains("k s1 0.6 Equation (B.6)", PageText(file, 3))
                    Assert.Contains("k s2 0.6 Equation (B.6)", PageText(file, 7))
+                   ' Dangerous events are counted per year; Table B.4's shielded aerial line not bonded.
+                   Assert.Contains("Expected anual number of dangerous events Symbol Result Equation Equation year -1 reference", PageText(file, 9))
+                   Assert.Contains("Shielded aerial line (power or TLC) 1 0.1", PageText(file, 14))
 
                    ' The power line is connected: its table is printed, the telecom line is not.
                    Dim services = PageText(file, 4)
