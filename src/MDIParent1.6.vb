@@ -88,7 +88,7 @@ Partial Public Class MDIParent1
                     Dim strFirstPage As String = "Risk management assessment according to IEC 62305-2:2010"
 
                     e.Graphics.MeasureString(Mid(strFirstPage, Cnt + 1), _
-                                mTheSmallBoldFont, New SizeF(PrintAreaWidthinMM, _
+                                mTheFont, New SizeF(PrintAreaWidthinMM, _
                                 PrintAreaHeightinMM), fmt, Charcnt, Linecnt)
 
                     ' Print the string defined above.
@@ -155,14 +155,14 @@ PrintAreaWidthinMM, BlockHeight)
                     ' The header bar is 500 wide, the same as five 100-wide cells, so the rows
                     ' below line up with it.
                     Dim Rec2 As New Rectangle(LeftMarginMM, TopMarginMM, 500, 50)
-                    e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), Rec2)
+                    e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                     e.Graphics.DrawRectangle(Pens.Black, Rec2)
 
 
                     TopMarginMM = TopMarginMM + 50
                     For LnCnt As Integer = 1 To 5
                         Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
-                        e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), Rec2)
+                        e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
                         e.Graphics.DrawString("test", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
                         LeftMarginMM = LeftMarginMM + 100
@@ -173,7 +173,7 @@ PrintAreaWidthinMM, BlockHeight)
                     LeftMarginMM = LeftMarginMM - (100 * 5)
                     For LnCnt As Integer = 1 To 5
                         Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
-                        e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), Rec2)
+                        e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
                         e.Graphics.DrawString("Δοκιμή", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
                         TopMarginMM = TopMarginMM + 40
@@ -215,7 +215,7 @@ PrintAreaWidthinMM, BlockHeight)
 
                     Dim strFirstPage As String = "Μελέτη αντικεραυνικής προστασίας σύμφωνα με το προτυπο IEC 62305-2:2010"
                     e.Graphics.MeasureString(Mid(strFirstPage, Cnt + 1), _
-                                mTheSmallBoldFont, New SizeF(PrintAreaWidthinMM, _
+                                mTheFont, New SizeF(PrintAreaWidthinMM, _
                                 PrintAreaHeightinMM), fmt, Charcnt, Linecnt)
 
                     ' Print the string defined above.
@@ -268,14 +268,14 @@ PrintAreaWidthinMM, BlockHeight)
 
                     TopMarginMM = PrintDocument1.DefaultPageSettings.Margins.Top
                     Dim Rec2 As New Rectangle(LeftMarginMM, TopMarginMM, 500, 50)
-                    e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), Rec2)
+                    e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                     e.Graphics.DrawRectangle(Pens.Black, Rec2)
 
 
                     TopMarginMM = TopMarginMM + 50
                     For LnVal As Integer = 1 To 5
                         Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
-                        e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), Rec2)
+                        e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
                         e.Graphics.DrawString("test", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
                         LeftMarginMM = LeftMarginMM + 100
@@ -284,7 +284,7 @@ PrintAreaWidthinMM, BlockHeight)
                     LeftMarginMM = LeftMarginMM - (100 * 5)
                     For LnVal As Integer = 1 To 5
                         Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
-                        e.Graphics.FillRectangle(New SolidBrush(SystemColors.ControlLight), Rec2)
+                        e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
                         e.Graphics.DrawString("Δοκιμή", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
                         TopMarginMM = TopMarginMM + 40
@@ -317,6 +317,7 @@ PrintAreaWidthinMM, BlockHeight)
 
         ' Case 2 ends the job with PageNumber at 3; BeginPrint sets it to 0 again for the next job.
         PageNumber += 1
+        mTheFont.Dispose() : mTheSmallBoldFont.Dispose() : mTheSmallFont.Dispose() : mTheSmallFont1.Dispose() : mTheSmallFont2.Dispose()
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint
