@@ -1,5 +1,5 @@
-' clsPDFCreator: a stand-in for the report class that the first commit's report code draws
-' through but whose source is missing. It is written from its callers (MDIParent1.5 to 1.19:
+' clsPDFCreator: a stand-in for the report class that the report code draws through but whose
+' source is missing. It is written from its callers (MDIParent1's print, export and report files:
 ' the export handlers, PDFHeader, PDFFooter and the page routines) and has only the members and
 ' enums they use. The PDF writing is handed on to PDFsharp. Coordinates are millimetres on an A4
 ' portrait page with y counted up from the bottom edge, as the callers assume, and font sizes are

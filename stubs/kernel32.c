@@ -1,5 +1,5 @@
 /* kernel32.c: a stand-in for the one Windows kernel32 call the program makes,
- * GetVolumeInformation (the licence check in MDIParent1_Load, src/MDIParent1.5.vb),
+ * GetVolumeInformation (the licence check in MDIParent1_Load, src/MDIParent1.LoadAndPrint.vb),
  * for Linux, where the program runs under Mono and no kernel32.dll exists.
  *
  * Built by src/WindowsApplication1.vbproj (not on Windows) into libkernel32.so beside

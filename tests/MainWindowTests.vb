@@ -25,7 +25,7 @@ Public Class MainWindowTests
 
     ''' <summary>
     ''' The controls behind each line of the file, in the order Save writes them
-    ''' (MDIParent1.2.vb) and Open reads them (MDIParent1.vb).
+    ''' (MDIParent1.Menus.vb) and Open reads them (MDIParent1.vb).
     ''' </summary>
     Private Shared Function FileControls() As Control()()
         Dim f5 = App.Forms.Form5, f1 = App.Forms.Form1, f2 = App.Forms.Form2, f3 = App.Forms.Form3
@@ -315,7 +315,7 @@ Public Class MainWindowTests
                    Dim was = Environment.GetEnvironmentVariable("MONO_HELP_VIEWER")
                    Environment.SetEnvironmentVariable("MONO_HELP_VIEWER", viewer)
                    Try
-                       ' What Load sets before the licence check (MDIParent1.5.vb:16), with LfPath the
+                       ' What Load sets before the licence check (MDIParent1.LoadAndPrint.vb:16), with LfPath the
                        ' program's folder: under the test host, LfPath names the host's own folder.
                        Dim folder = Path.GetDirectoryName(GetType(MDIParent1).Assembly.Location)
                        main.HelpProvider1.HelpNamespace = folder & "\common\help\HELP.htm"
