@@ -5,8 +5,6 @@ Imports System.text
 Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
 
-    Private stateValue As Integer
-
     Private Sub AnnexPage3()
 
         With clPDF

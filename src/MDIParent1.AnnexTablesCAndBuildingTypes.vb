@@ -295,10 +295,8 @@ Partial Public Class MDIParent1
             .DrawMultilineText(21, 105, 32, 20, "Industrial building", "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             .DrawMultilineText(21, 70, 32, 20, "Commercial", "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             .DrawMultilineText(21, 50, 32, 20, "Livestock housing", "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
-            intRow = 0
-            ' Rows 0 to 40 are 41 records, so LoadStructure2 must have filled at least 287 fields
-            ' (41 × 7). Rows step down 5 units: row 0 is at 246 and row 40 at 46, just above the
-            ' bottom edge at 40.
+            ' Rows 0 to 40 are the 41 records that LoadStructure fills. Rows step down 5 units: row 0
+            ' is at 246 and row 40 at 46, just above the bottom edge at 40.
             For intRow = 0 To 40
                 sngY = 246 - (intRow * 5)
                 .DrawText(57, sngY, StructureL(intRow).Name, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)

@@ -2,7 +2,6 @@ Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
 
     Private components As System.ComponentModel.IContainer
-    Private a As Integer
 
     ''' <summary>
     ''' The lists that both language items relabel and that keep their choice by position, as both

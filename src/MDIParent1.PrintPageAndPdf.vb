@@ -17,8 +17,6 @@ Partial Public Class MDIParent1
         Dim mTheFont As Font = New Font("Arial", 28, FontStyle.Bold)
         Dim mTheSmallBoldFont As Font = New Font("Arial", 14, FontStyle.Regular)
         Dim mTheSmallFont As Font = New Font("Arial", 12, FontStyle.Regular)
-        Dim mTheSmallFont1 As Font = New Font("Arial", 10, FontStyle.Regular)
-        Dim mTheSmallFont2 As Font = New Font("Arial", 8, FontStyle.Regular)
         Dim PrintAreaHeightinMM As Integer
         Dim PrintAreaWidthinMM As Integer
         Dim LeftMarginMM As Integer
@@ -317,7 +315,7 @@ PrintAreaWidthinMM, BlockHeight)
 
         ' Case 2 ends the job with PageNumber at 3; BeginPrint sets it to 0 again for the next job.
         PageNumber += 1
-        mTheFont.Dispose() : mTheSmallBoldFont.Dispose() : mTheSmallFont.Dispose() : mTheSmallFont1.Dispose() : mTheSmallFont2.Dispose()
+        mTheFont.Dispose() : mTheSmallBoldFont.Dispose() : mTheSmallFont.Dispose()
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint

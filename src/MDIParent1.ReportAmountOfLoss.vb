@@ -7,7 +7,6 @@ Partial Public Class MDIParent1
     '' pdf page 9
     Private Sub Page9()
 
-        Dim strText As String = ""
         ' Draws page 9 from values already held in Loss and Probability, and computes nothing
         ' itself. Larger y is higher on the page, so each heading sits above its table and rows
         ' run from the top edge down.

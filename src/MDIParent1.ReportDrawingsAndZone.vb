@@ -137,7 +137,6 @@ Partial Public Class MDIParent1
     ''' </summary>
     Private Sub Page6()       'valid factors for zone (inside building)
         Dim txt As String = ""
-        Dim count As Integer
         With clPDF
             .BeginPage()
 
@@ -166,9 +165,6 @@ Partial Public Class MDIParent1
 
             ' This divider runs only from 118 down to 70. It splits the first column into service
             ' name and "Internal wiring" for the four ks3 rows.
-            .MoveTo(40.0!, 118.0!)
-            .LineTo(40.0!, 70.0!, clsPDFCreator.pdfPathOptions.Stroked)
-
             .MoveTo(40.0!, 118.0!)
             .LineTo(40.0!, 70.0!, clsPDFCreator.pdfPathOptions.Stroked)
 
@@ -216,15 +212,14 @@ Partial Public Class MDIParent1
             ' texts use width 68 or 58 so they stay left of 130.
             .DrawMultilineText(21.0!, 228.0!, 39.0!, 20.0!, "Protection against shock (flash to structure)", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             With Form3
-                count = 0
                 ' The selected measures are joined in checkbox order, each appended text followed
                 ' by ". ".
                 If .CheckBox1.Checked = True Then txt = .CheckBox1.Text
-                If .CheckBox2.Checked = True Then count += 1 : txt = txt & .CheckBox2.Text & ". "
-                If .CheckBox3.Checked = True Then count += 1 : txt = txt & .CheckBox3.Text & ". "
-                If .CheckBox4.Checked = True Then count += 1 : txt = txt & .CheckBox4.Text & ". "
-                If .CheckBox5.Checked = True Then count += 1 : txt = txt & .CheckBox5.Text & ". "
-                If .CheckBox6.Checked = True Then count += 1 : txt = txt & .CheckBox6.Text & ". "
+                If .CheckBox2.Checked = True Then txt = txt & .CheckBox2.Text & ". "
+                If .CheckBox3.Checked = True Then txt = txt & .CheckBox3.Text & ". "
+                If .CheckBox4.Checked = True Then txt = txt & .CheckBox4.Text & ". "
+                If .CheckBox5.Checked = True Then txt = txt & .CheckBox5.Text & ". "
+                If .CheckBox6.Checked = True Then txt = txt & .CheckBox6.Text & ". "
             End With
             ' The box is 30 high, so a long list of measures can wrap into the PTU row below.
             .DrawMultilineText(61.0!, 234.0!, 68.0!, 30.0!, txt, "Fnt2", 10.0!, clsPDFCreator.pdfTextAlign.pdfAlignLeft)

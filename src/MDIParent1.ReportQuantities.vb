@@ -15,10 +15,8 @@ Partial Public Class MDIParent1
     Private Sub Page8()
         'PDF Page 8
         '---------------------------------------------
-        Dim strTmp2 As String
         Dim PDF As clsPDFCreator
 
-        strTmp2 = ""
 
         ' PDF is only a local alias of clPDF, so drawing through it adds to that same document
         ' object.

@@ -7,9 +7,7 @@ Partial Public Class MDIParent1
     ''' EndPage runs at the end.
     ''' </summary>
     Private Sub Page1()
-        Dim s As String
         Dim pgw As Integer
-        s = ""
         ' Grey level for the highlight band behind a chosen option. RGB(240, 240, 240) is a very
         ' light grey, so the bold black label stays readable on it.
         pgw = 240

@@ -11,8 +11,6 @@ Partial Public Class MDIParent1
     ''' RiskComponents, Risk.R1 to R4 and RToler matches columns L1 to L4.
     ''' </summary>
     Private Sub Page10()
-        Dim Portoli_Rischio As String
-        Portoli_Rischio = ""
 
         With clPDF
             .BeginPage()

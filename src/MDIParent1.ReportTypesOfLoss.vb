@@ -8,8 +8,6 @@ Partial Public Class MDIParent1
     ''' paragraphs below it. Y grows upward, so each later row has a smaller y.
     ''' </summary>
     Private Sub Page7()
-        Dim strType As String = ""
-
         With clPDF
             ' BeginPage must come before any drawing, and EndPage below closes it, so header and
             ' footer land on this page.
