@@ -302,12 +302,12 @@ Partial Public Class MDIParent1
                 .DrawText(57, sngY, StructureL(intRow).Name, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
                 ' Value columns are 15 units wide. 117.5 is the centre between 110 and 125, and so
                 ' on up to 192.5 between 185 and 200.
-                .DrawText(117.5, sngY, CStr(StructureL(intRow).iLt1), "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(132.5, sngY, CStr(StructureL(intRow).iLt4), "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(147.5, sngY, CStr(StructureL(intRow).iLf1), "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(162.5, sngY, CStr(StructureL(intRow).iLf4), "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(177.5, sngY, CStr(StructureL(intRow).iLo1), "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(192.5, sngY, CStr(StructureL(intRow).iLo4), "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(117.5, sngY, StructureL(intRow).iLt1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(132.5, sngY, StructureL(intRow).iLt4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(147.5, sngY, StructureL(intRow).iLf1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(162.5, sngY, StructureL(intRow).iLf4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(177.5, sngY, StructureL(intRow).iLo1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(192.5, sngY, StructureL(intRow).iLo4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
             Next
             .DrawText(20, 30, "The above parameters are from the tables C.2, C.8, C.9 and  C.12 of EN 62305-2 standard", "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             .EndPage()

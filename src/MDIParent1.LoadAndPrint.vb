@@ -378,7 +378,7 @@ Partial Public Class MDIParent1
 
 
                 .StartObject("Footers", clsPDFCreator.pdfObjectType.pdfNotFirstPage)
-                .DrawText(200, 15, "of " & Trim(CStr(.mvarPages - 1)), "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfAlignRight, 0)
+                .DrawText(200, 15, "of " & Trim$(.mvarPages - 1), "Fnt4", 10, clsPDFCreator.pdfTextAlign.pdfAlignRight, 0)
                 .EndObject()
                 .ClosePDFFile()
             End With

@@ -139,7 +139,7 @@ Partial Public Class MDIParent1
                 .DrawMultilineText(62, y - 62, 58, 20, "No adjacent structure", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
                 .DrawText(140, y - 62, "C", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
                 .DrawText(143, y - 63, "dj", "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
-                .DrawText(160, y - 62, (0), "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
+                .DrawText(160, y - 62, 0, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
                 .DrawText(172, y - 62, "Table A.1", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
 
                 .DrawText(22, y - 68, "Withstand voltage (KV)", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)

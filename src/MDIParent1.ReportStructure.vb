@@ -57,9 +57,9 @@ Partial Public Class MDIParent1
         PDF.DrawText(140, 240, "N", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         ' Subscripts use size 8, shifted about 3 right and 1 down from the main symbol.
         PDF.DrawText(143, 239, "G", "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
-        ' The printed value is one tenth of Td, for example 25 gives 2.5. CStr formats with the
-        ' current culture's decimal separator.
-        PDF.DrawText(160, 240, CStr(0.1 * Td), "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
+        ' The printed value is one tenth of Td, for example 25 gives 2.5, written with the current
+        ' culture's decimal separator.
+        PDF.DrawText(160, 240, 0.1 * Td, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(172, 240, "Equation (A.1)", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
         PDF.DrawText(22, 234, "Structure dimensions", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
         PDF.DrawText(62, 234, "m x m x m", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
@@ -70,7 +70,7 @@ Partial Public Class MDIParent1
         PDF.DrawMultilineText(62, 228, 59, 20, Form1.ComboBox2.Text, "Fnt2", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
         PDF.DrawText(140, 225, "C", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(143, 224, "D", "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
-        PDF.DrawText(160, 225, CStr(StructureBuilding.Cd), "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
+        PDF.DrawText(160, 225, StructureBuilding.Cd, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(172, 225, "Table A.1", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
 
         PDF.DrawText(22, 204, "Equipotential bonding", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
@@ -89,7 +89,7 @@ Partial Public Class MDIParent1
         PDF.DrawMultilineText(62, 216, 60, 20, Protection, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
         PDF.DrawText(140, 204, "P", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(143, 203, "EB", "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
-        PDF.DrawText(160, 204, CStr(Probability.PSPD), "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
+        PDF.DrawText(160, 204, Probability.PSPD, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(172, 204, "Table B.7", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
 
         PDF.DrawMultilineText(22, 174, 38, 30, "Lightning protection system (LPS)", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
@@ -108,14 +108,14 @@ Partial Public Class MDIParent1
         PDF.DrawMultilineText(62, 186, 60, 20, Protection, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
         PDF.DrawText(140, 174, "P", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(142, 173, "B", "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
-        PDF.DrawText(160, 174, CStr(Probability.PB), "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
+        PDF.DrawText(160, 174, Probability.PB, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(172, 174, "Table B.2", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
 
         PDF.DrawText(22, 152, "External spatial shield", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
         PDF.DrawText(62, 152, "Screening effectivenss", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
         PDF.DrawText(140, 152, "k", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(143, 151, "s1", "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
-        PDF.DrawText(160, 152, CStr(Probability.ks1), "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
+        PDF.DrawText(160, 152, Probability.ks1, "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfCenter, 0)
         PDF.DrawText(172, 152, "Equation (B.6)", "Fnt2", 10, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
 
         'Assumption
