@@ -15,12 +15,12 @@ Partial Public Class MDIParent1
         Static Cnt As Integer
         Dim Charcnt As Integer
         Dim mTheFont As Font = New Font("Arial", 28, FontStyle.Bold)
-        Dim mTheSmallBoldFont As Font = New Font("Arial", 14, FontStyle.Regular)
+        Dim mTheMediumFont As Font = New Font("Arial", 14, FontStyle.Regular)
         Dim mTheSmallFont As Font = New Font("Arial", 12, FontStyle.Regular)
-        Dim PrintAreaHeightinMM As Integer
-        Dim PrintAreaWidthinMM As Integer
-        Dim LeftMarginMM As Integer
-        Dim TopMarginMM As Integer
+        Dim PrintAreaHeight As Integer
+        Dim PrintAreaWidth As Integer
+        Dim LeftMargin As Integer
+        Dim TopMargin As Integer
 
         ' Isolate the default page settings within an enumeration of
         ' paper sizes to look for the PaperKind of A4.
@@ -36,35 +36,35 @@ Partial Public Class MDIParent1
         Next
 
         ' Capture the printer's area definitions for the selected paper.
-        PrintAreaHeightinMM = PS.PaperSize.Height - _
+        PrintAreaHeight = PS.PaperSize.Height - _
             PS.Margins.Top - PS.Margins.Bottom
         ' For A4 (827 x 1169) with 100 on every margin, the print area is 627 wide and 969 high.
-        PrintAreaWidthinMM = PS.PaperSize.Width - _
+        PrintAreaWidth = PS.PaperSize.Width - _
             PS.Margins.Left - PS.Margins.Right
-        LeftMarginMM = PS.Margins.Left
-        TopMarginMM = PS.Margins.Top
+        LeftMargin = PS.Margins.Left
+        TopMargin = PS.Margins.Top
         PS = Nothing
         ' if the user selects Landscape Mode chosen then flip the printing area so
         ' that the right side is printed.  Remember that this process only changes the 
         ' Rectangle area of the printed page.  The orientation of the page is 
         ' changed by the PrintDocument1.DefaultPageSettings.Landscape method.
         If PrintDocument1.DefaultPageSettings.Landscape Then
-            Dim intHold As Integer = PrintAreaHeightinMM
-            PrintAreaHeightinMM = PrintAreaWidthinMM
-            PrintAreaWidthinMM = intHold
+            Dim intHold As Integer = PrintAreaHeight
+            PrintAreaHeight = PrintAreaWidth
+            PrintAreaWidth = intHold
         End If
 
         ' Create the printing rectangle
         Dim PrintingRectangle As _
-                        New Rectangle(LeftMarginMM, TopMarginMM, _
-                        PrintAreaWidthinMM, PrintAreaHeightinMM)
+                        New Rectangle(LeftMargin, TopMargin, _
+                        PrintAreaWidth, PrintAreaHeight)
         ' With the default format, text starts at the top-left of each cell.
         Dim sf As StringFormat = New StringFormat()
         ' Compute the lines to be displayed per page using the basic premise
         ' that the height of the printing area will be divided
         ' by the height of the font.
         Dim LinesPerPage As Integer = _
-            PrintAreaHeightinMM / mTheSmallBoldFont.Height
+            PrintAreaHeight / mTheMediumFont.Height
         ' Use the LineLimit flag to ensure you will only print the maximum
         ' number of lines which are available in the printing area.  Note 
         ' that the value assigned to Charcnt and Linecnt will come out of the
@@ -86,8 +86,8 @@ Partial Public Class MDIParent1
                     Dim strFirstPage As String = "Risk management assessment according to IEC 62305-2:2010"
 
                     e.Graphics.MeasureString(Mid(strFirstPage, Cnt + 1), _
-                                mTheFont, New SizeF(PrintAreaWidthinMM, _
-                                PrintAreaHeightinMM), fmt, Charcnt, Linecnt)
+                                mTheFont, New SizeF(PrintAreaWidth, _
+                                PrintAreaHeight), fmt, Charcnt, Linecnt)
 
                     ' Print the string defined above.
                     e.Graphics.DrawString(strFirstPage, mTheFont, Brushes.Black, _
@@ -96,13 +96,13 @@ Partial Public Class MDIParent1
                     ' Linecnt is the number of lines the title takes, and two extra line heights
                     ' leave a gap. For a one-line title this moves down three heights of the
                     ' 28-point font.
-                    TopMarginMM = TopMarginMM + mTheFont.Height * (Linecnt + 2)
+                    TopMargin = TopMargin + mTheFont.Height * (Linecnt + 2)
 
                     ' The four fields with blank lines between them take seven lines of the
                     ' 14-point font, so eight leaves one spare.
-                    Dim BlockHeight As Integer = mTheSmallBoldFont.Height * 8
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-                    PrintAreaWidthinMM, BlockHeight)
+                    Dim BlockHeight As Integer = mTheMediumFont.Height * 8
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+                    PrintAreaWidth, BlockHeight)
 
                     strFirstPage = "Code: " & StructureBuilding.Code & _
                     vbLf & vbLf & "Name: " & StructureBuilding.Name & vbLf & vbLf & _
@@ -110,28 +110,28 @@ Partial Public Class MDIParent1
                     "Engineer name: " & StructureBuilding.EngineerName
 
                     e.Graphics.MeasureString(Mid(strFirstPage, Cnt + 1), _
-                                mTheSmallBoldFont, New SizeF(PrintAreaWidthinMM, _
+                                mTheMediumFont, New SizeF(PrintAreaWidth, _
                                 BlockHeight), fmt, Charcnt, Linecnt)
 
-                    e.Graphics.DrawString(strFirstPage, mTheSmallBoldFont, Brushes.Black, PrintingRectangle, fmt)
-                    TopMarginMM = TopMarginMM + (mTheFont.Height + BlockHeight)
+                    e.Graphics.DrawString(strFirstPage, mTheMediumFont, Brushes.Black, PrintingRectangle, fmt)
+                    TopMargin = TopMargin + (mTheFont.Height + BlockHeight)
                     ' Places the date and signature 500 hundredths of an inch (5 inches) from the
                     ' page edge, toward the right.
-                    LeftMarginMM = 500
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-PrintAreaWidthinMM, BlockHeight)
+                    LeftMargin = 500
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+PrintAreaWidth, BlockHeight)
                     ' Today is turned into text using the current culture's date format.
                     e.Graphics.DrawString(Today, mTheSmallFont, Brushes.Black, _
             PrintingRectangle, fmt)
-                    TopMarginMM = TopMarginMM + mTheFont.Height
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-PrintAreaWidthinMM, BlockHeight)
+                    TopMargin = TopMargin + mTheFont.Height
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+PrintAreaWidth, BlockHeight)
                     e.Graphics.DrawString("Engineer signature", mTheSmallFont, Brushes.Black, _
             PrintingRectangle, fmt)
-                    TopMarginMM = TopMarginMM + 320
-                    LeftMarginMM = PrintDocument1.DefaultPageSettings.Margins.Left
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-                           PrintAreaWidthinMM, BlockHeight)
+                    TopMargin = TopMargin + 320
+                    LeftMargin = PrintDocument1.DefaultPageSettings.Margins.Left
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+                           PrintAreaWidth, BlockHeight)
                     e.Graphics.DrawString("Note: This software can be used to calculate Risk Management" & _
                    " according to IEC 62305-2 standard, and does not replace the standard in any circumstance." & _
                     " One can use the standard to make Risk Management calculations.", mTheSmallFont, Brushes.Black, _
@@ -147,50 +147,50 @@ PrintAreaWidthinMM, BlockHeight)
 
                 Case 1
 
-                    ' The table starts at the top-left margin, since LeftMarginMM still holds the
+                    ' The table starts at the top-left margin, since LeftMargin still holds the
                     ' margin read for this call.
-                    TopMarginMM = PrintDocument1.DefaultPageSettings.Margins.Top
+                    TopMargin = PrintDocument1.DefaultPageSettings.Margins.Top
                     ' The header bar is 500 wide, the same as five 100-wide cells, so the rows
                     ' below line up with it.
-                    Dim Rec2 As New Rectangle(LeftMarginMM, TopMarginMM, 500, 50)
+                    Dim Rec2 As New Rectangle(LeftMargin, TopMargin, 500, 50)
                     e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                     e.Graphics.DrawRectangle(Pens.Black, Rec2)
 
 
-                    TopMarginMM = TopMarginMM + 50
+                    TopMargin = TopMargin + 50
                     For LnCnt As Integer = 1 To 5
-                        Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
+                        Rec2 = New Rectangle(LeftMargin, TopMargin, 100, 40)
                         e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
-                        e.Graphics.DrawString("test", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
-                        LeftMarginMM = LeftMarginMM + 100
+                        e.Graphics.DrawString("test", mTheMediumFont, Brushes.Black, Rec2, sf)
+                        LeftMargin = LeftMargin + 100
                     Next
-                    TopMarginMM = TopMarginMM + 40
+                    TopMargin = TopMargin + 40
                     ' Steps back over the five cells drawn above so the column starts at the left
                     ' edge.
-                    LeftMarginMM = LeftMarginMM - (100 * 5)
+                    LeftMargin = LeftMargin - (100 * 5)
                     For LnCnt As Integer = 1 To 5
-                        Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
+                        Rec2 = New Rectangle(LeftMargin, TopMargin, 100, 40)
                         e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
-                        e.Graphics.DrawString("Δοκιμή", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
-                        TopMarginMM = TopMarginMM + 40
+                        e.Graphics.DrawString("Δοκιμή", mTheMediumFont, Brushes.Black, Rec2, sf)
+                        TopMargin = TopMargin + 40
 
                     Next
                     ' The grid starts to the right of the first column; its four 100-wide cells
                     ' plus the column make up the 500 width of the header.
-                    LeftMarginMM = LeftMarginMM + Rec2.Width
-                    TopMarginMM = TopMarginMM - (40 * 6)
+                    LeftMargin = LeftMargin + Rec2.Width
+                    TopMargin = TopMargin - (40 * 6)
                     For LnCnt2 As Integer = 1 To 5
-                        TopMarginMM = TopMarginMM + 40
+                        TopMargin = TopMargin + 40
                         For LnCnt As Integer = 1 To 4
-                            Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
+                            Rec2 = New Rectangle(LeftMargin, TopMargin, 100, 40)
                             e.Graphics.DrawRectangle(Pens.Black, Rec2)
-                            e.Graphics.DrawString("b", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
-                            LeftMarginMM = LeftMarginMM + 100
+                            e.Graphics.DrawString("b", mTheMediumFont, Brushes.Black, Rec2, sf)
+                            LeftMargin = LeftMargin + 100
                         Next
                         ' Returns to the grid's left edge before the next row.
-                        LeftMarginMM = LeftMarginMM - (100 * 4)
+                        LeftMargin = LeftMargin - (100 * 4)
                     Next
                     e.HasMorePages = True
 
@@ -198,9 +198,9 @@ PrintAreaWidthinMM, BlockHeight)
                 Case 2
 
 
-                    e.Graphics.DrawString("33", mTheSmallBoldFont, Brushes.Black, 100, 100)
-                    e.Graphics.DrawString("33", mTheSmallBoldFont, Brushes.Black, 250, 100)
-                    e.Graphics.DrawString("33", mTheSmallBoldFont, Brushes.Black, 320, 100)
+                    e.Graphics.DrawString("33", mTheMediumFont, Brushes.Black, 100, 100)
+                    e.Graphics.DrawString("33", mTheMediumFont, Brushes.Black, 250, 100)
+                    e.Graphics.DrawString("33", mTheMediumFont, Brushes.Black, 320, 100)
                     e.HasMorePages = False
 
 
@@ -213,18 +213,18 @@ PrintAreaWidthinMM, BlockHeight)
 
                     Dim strFirstPage As String = "Μελέτη αντικεραυνικής προστασίας σύμφωνα με το προτυπο IEC 62305-2:2010"
                     e.Graphics.MeasureString(Mid(strFirstPage, Cnt + 1), _
-                                mTheFont, New SizeF(PrintAreaWidthinMM, _
-                                PrintAreaHeightinMM), fmt, Charcnt, Linecnt)
+                                mTheFont, New SizeF(PrintAreaWidth, _
+                                PrintAreaHeight), fmt, Charcnt, Linecnt)
 
                     ' Print the string defined above.
                     e.Graphics.DrawString(strFirstPage, mTheFont, Brushes.Black, _
                             PrintingRectangle, fmt)
 
-                    TopMarginMM = TopMarginMM + mTheFont.Height * (Linecnt + 2)
+                    TopMargin = TopMargin + mTheFont.Height * (Linecnt + 2)
 
-                    Dim BlockHeight As Integer = mTheSmallBoldFont.Height * 8
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-                    PrintAreaWidthinMM, BlockHeight)
+                    Dim BlockHeight As Integer = mTheMediumFont.Height * 8
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+                    PrintAreaWidth, BlockHeight)
 
                     strFirstPage = "Κωδικός: " & StructureBuilding.Code & _
                     vbLf & vbLf & "Ιδιοκτήτης: " & StructureBuilding.Name & vbLf & vbLf & _
@@ -232,25 +232,25 @@ PrintAreaWidthinMM, BlockHeight)
                     "Μηχανικός: " & StructureBuilding.EngineerName
 
                     e.Graphics.MeasureString(Mid(strFirstPage, Cnt + 1), _
-                                mTheSmallBoldFont, New SizeF(PrintAreaWidthinMM, _
+                                mTheMediumFont, New SizeF(PrintAreaWidth, _
                                 BlockHeight), fmt, Charcnt, Linecnt)
 
-                    e.Graphics.DrawString(strFirstPage, mTheSmallBoldFont, Brushes.Black, PrintingRectangle, fmt)
-                    TopMarginMM = TopMarginMM + (mTheFont.Height + BlockHeight)
-                    LeftMarginMM = 500
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-PrintAreaWidthinMM, BlockHeight)
+                    e.Graphics.DrawString(strFirstPage, mTheMediumFont, Brushes.Black, PrintingRectangle, fmt)
+                    TopMargin = TopMargin + (mTheFont.Height + BlockHeight)
+                    LeftMargin = 500
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+PrintAreaWidth, BlockHeight)
                     e.Graphics.DrawString(Today, mTheSmallFont, Brushes.Black, _
             PrintingRectangle, fmt)
-                    TopMarginMM = TopMarginMM + mTheFont.Height
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-PrintAreaWidthinMM, BlockHeight)
+                    TopMargin = TopMargin + mTheFont.Height
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+PrintAreaWidth, BlockHeight)
                     e.Graphics.DrawString("Υπογραφή Μηχανικού", mTheSmallFont, Brushes.Black, _
             PrintingRectangle, fmt)
-                    TopMarginMM = TopMarginMM + 320
-                    LeftMarginMM = PrintDocument1.DefaultPageSettings.Margins.Left
-                    PrintingRectangle = New Rectangle(LeftMarginMM, TopMarginMM, _
-                           PrintAreaWidthinMM, BlockHeight)
+                    TopMargin = TopMargin + 320
+                    LeftMargin = PrintDocument1.DefaultPageSettings.Margins.Left
+                    PrintingRectangle = New Rectangle(LeftMargin, TopMargin, _
+                           PrintAreaWidth, BlockHeight)
                     e.Graphics.DrawString("Σημείωση: This software can be used to calculate Risk Management" & _
                    " according to IEC 62305-2 standard, and does not replace the standard in any circumstance." & _
                     " One can use the standard to make Risk Management calculations.", mTheSmallFont, Brushes.Black, _
@@ -264,40 +264,40 @@ PrintAreaWidthinMM, BlockHeight)
 
                 Case 1
 
-                    TopMarginMM = PrintDocument1.DefaultPageSettings.Margins.Top
-                    Dim Rec2 As New Rectangle(LeftMarginMM, TopMarginMM, 500, 50)
+                    TopMargin = PrintDocument1.DefaultPageSettings.Margins.Top
+                    Dim Rec2 As New Rectangle(LeftMargin, TopMargin, 500, 50)
                     e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                     e.Graphics.DrawRectangle(Pens.Black, Rec2)
 
 
-                    TopMarginMM = TopMarginMM + 50
-                    For LnVal As Integer = 1 To 5
-                        Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
+                    TopMargin = TopMargin + 50
+                    For LnCnt As Integer = 1 To 5
+                        Rec2 = New Rectangle(LeftMargin, TopMargin, 100, 40)
                         e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
-                        e.Graphics.DrawString("test", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
-                        LeftMarginMM = LeftMarginMM + 100
+                        e.Graphics.DrawString("test", mTheMediumFont, Brushes.Black, Rec2, sf)
+                        LeftMargin = LeftMargin + 100
                     Next
-                    TopMarginMM = TopMarginMM + 40
-                    LeftMarginMM = LeftMarginMM - (100 * 5)
-                    For LnVal As Integer = 1 To 5
-                        Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
+                    TopMargin = TopMargin + 40
+                    LeftMargin = LeftMargin - (100 * 5)
+                    For LnCnt As Integer = 1 To 5
+                        Rec2 = New Rectangle(LeftMargin, TopMargin, 100, 40)
                         e.Graphics.FillRectangle(SystemBrushes.ControlLight, Rec2)
                         e.Graphics.DrawRectangle(Pens.Black, Rec2)
-                        e.Graphics.DrawString("Δοκιμή", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
-                        TopMarginMM = TopMarginMM + 40
+                        e.Graphics.DrawString("Δοκιμή", mTheMediumFont, Brushes.Black, Rec2, sf)
+                        TopMargin = TopMargin + 40
                     Next
-                    LeftMarginMM = LeftMarginMM + Rec2.Width
-                    TopMarginMM = TopMarginMM - (40 * 6)
-                    For LnVal As Integer = 1 To 5
-                        TopMarginMM = TopMarginMM + 40
-                        For LnVal2 As Integer = 1 To 4
-                            Rec2 = New Rectangle(LeftMarginMM, TopMarginMM, 100, 40)
+                    LeftMargin = LeftMargin + Rec2.Width
+                    TopMargin = TopMargin - (40 * 6)
+                    For LnCnt2 As Integer = 1 To 5
+                        TopMargin = TopMargin + 40
+                        For LnCnt As Integer = 1 To 4
+                            Rec2 = New Rectangle(LeftMargin, TopMargin, 100, 40)
                             e.Graphics.DrawRectangle(Pens.Black, Rec2)
-                            e.Graphics.DrawString("b", mTheSmallBoldFont, Brushes.Black, Rec2, sf)
-                            LeftMarginMM = LeftMarginMM + 100
+                            e.Graphics.DrawString("b", mTheMediumFont, Brushes.Black, Rec2, sf)
+                            LeftMargin = LeftMargin + 100
                         Next
-                        LeftMarginMM = LeftMarginMM - (100 * 4)
+                        LeftMargin = LeftMargin - (100 * 4)
                     Next
                     e.HasMorePages = True
 
@@ -305,9 +305,9 @@ PrintAreaWidthinMM, BlockHeight)
                 Case 2
 
 
-                    e.Graphics.DrawString("33", mTheSmallBoldFont, Brushes.Black, 100, 100)
-                    e.Graphics.DrawString("33", mTheSmallBoldFont, Brushes.Black, 250, 100)
-                    e.Graphics.DrawString("33", mTheSmallBoldFont, Brushes.Black, 320, 100)
+                    e.Graphics.DrawString("33", mTheMediumFont, Brushes.Black, 100, 100)
+                    e.Graphics.DrawString("33", mTheMediumFont, Brushes.Black, 250, 100)
+                    e.Graphics.DrawString("33", mTheMediumFont, Brushes.Black, 320, 100)
                     e.HasMorePages = False
 
             End Select
@@ -315,7 +315,7 @@ PrintAreaWidthinMM, BlockHeight)
 
         ' Case 2 ends the job with PageNumber at 3; BeginPrint sets it to 0 again for the next job.
         PageNumber += 1
-        mTheFont.Dispose() : mTheSmallBoldFont.Dispose() : mTheSmallFont.Dispose()
+        mTheFont.Dispose() : mTheMediumFont.Dispose() : mTheSmallFont.Dispose()
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As PrintEventArgs) Handles PrintDocument1.BeginPrint
