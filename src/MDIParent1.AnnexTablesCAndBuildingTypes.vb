@@ -215,7 +215,7 @@ Partial Public Class MDIParent1
 
     Private Sub AnnexPage7()
         Dim intRow As Integer
-        Dim sngY As Double
+        Dim dblY As Double
         With clPDF
             .BeginPage()
             PDFHeader()
@@ -298,16 +298,16 @@ Partial Public Class MDIParent1
             ' Rows 0 to 40 are the 41 records that LoadStructure fills. Rows step down 5 units: row 0
             ' is at 246 and row 40 at 46, just above the bottom edge at 40.
             For intRow = 0 To 40
-                sngY = 246 - (intRow * 5)
-                .DrawText(57, sngY, StructureL(intRow).Name, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
+                dblY = 246 - (intRow * 5)
+                .DrawText(57, dblY, StructureL(intRow).Name, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
                 ' Value columns are 15 units wide. 117.5 is the centre between 110 and 125, and so
                 ' on up to 192.5 between 185 and 200.
-                .DrawText(117.5, sngY, StructureL(intRow).iLt1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(132.5, sngY, StructureL(intRow).iLt4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(147.5, sngY, StructureL(intRow).iLf1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(162.5, sngY, StructureL(intRow).iLf4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(177.5, sngY, StructureL(intRow).iLo1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
-                .DrawText(192.5, sngY, StructureL(intRow).iLo4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(117.5, dblY, StructureL(intRow).iLt1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(132.5, dblY, StructureL(intRow).iLt4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(147.5, dblY, StructureL(intRow).iLf1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(162.5, dblY, StructureL(intRow).iLf4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(177.5, dblY, StructureL(intRow).iLo1, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
+                .DrawText(192.5, dblY, StructureL(intRow).iLo4, "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfCenter)
             Next
             .DrawText(20, 30, "The above parameters are from the tables C.2, C.8, C.9 and  C.12 of EN 62305-2 standard", "Fnt4", 9, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             .EndPage()
@@ -367,22 +367,22 @@ Partial Public Class MDIParent1
                 End Try
             Loop
         End Using
-        Dim intTime As Integer
+        Dim intField As Integer
         ' Fields are regrouped seven at a time: name, then Lt1, Lt4, Lf1, Lf4, Lo1, Lo4. A final
-        ' group with fewer than seven fields still reads Lstring up to intTime + 6, past the last
+        ' group with fewer than seven fields still reads Lstring up to intField + 6, past the last
         ' entry this call filled.
-        For intTime = 0 To j - 1
-            If intTime Mod 7 = 0 Then
-                ' This line is only reached when intTime is a multiple of 7, so the floating
-                ' division intTime / 7 is exact. For intTime = 14, record 2 takes fields
+        For intField = 0 To j - 1
+            If intField Mod 7 = 0 Then
+                ' This line is only reached when intField is a multiple of 7, so the floating
+                ' division intField / 7 is exact. For intField = 14, record 2 takes fields
                 ' Lstring(14) to Lstring(20).
-                StructureL(intTime / 7).Name = Lstring(intTime)
-                StructureL(intTime / 7).iLt1 = Lstring(intTime + 1)
-                StructureL(intTime / 7).iLt4 = Lstring(intTime + 2)
-                StructureL(intTime / 7).iLf1 = Lstring(intTime + 3)
-                StructureL(intTime / 7).iLf4 = Lstring(intTime + 4)
-                StructureL(intTime / 7).iLo1 = Lstring(intTime + 5)
-                StructureL(intTime / 7).iLo4 = Lstring(intTime + 6)
+                StructureL(intField / 7).Name = Lstring(intField)
+                StructureL(intField / 7).iLt1 = Lstring(intField + 1)
+                StructureL(intField / 7).iLt4 = Lstring(intField + 2)
+                StructureL(intField / 7).iLf1 = Lstring(intField + 3)
+                StructureL(intField / 7).iLf4 = Lstring(intField + 4)
+                StructureL(intField / 7).iLo1 = Lstring(intField + 5)
+                StructureL(intField / 7).iLo4 = Lstring(intField + 6)
             End If
         Next
     End Sub

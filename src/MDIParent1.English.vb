@@ -392,8 +392,8 @@ Partial Public Class MDIParent1
             .ComboBox22.Items.Add("Shielded cable")
         End With
 
-        For Each list As KeyValuePair(Of ComboBox, Integer) In Chosen
-            list.Key.SelectedIndex = list.Value
+        For Each choice As KeyValuePair(Of ComboBox, Integer) In Chosen
+            choice.Key.SelectedIndex = choice.Value
         Next
 
         ' Form3 holds the protection measures the user picks, grouped as the five numbered methods

@@ -374,8 +374,8 @@ Partial Public Class MDIParent1
             .ComboBox22.Items.Add("Μονωμένα καλώδια")
         End With
 
-        For Each list As KeyValuePair(Of ComboBox, Integer) In Chosen
-            list.Key.SelectedIndex = list.Value
+        For Each choice As KeyValuePair(Of ComboBox, Integer) In Chosen
+            choice.Key.SelectedIndex = choice.Value
         Next
 
         ' Every change on Form3 is a caption. The chosen protection level, SPD level and measures

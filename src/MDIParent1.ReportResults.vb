@@ -7,10 +7,10 @@ Partial Public Class MDIParent1
     ''' EndPage runs at the end.
     ''' </summary>
     Private Sub Page1()
-        Dim pgw As Integer
+        Dim HighlightGrey As Integer
         ' Grey level for the highlight band behind a chosen option. RGB(240, 240, 240) is a very
         ' light grey, so the bold black label stays readable on it.
-        pgw = 240
+        HighlightGrey = 240
         With clPDF
             .BeginPage()
             ' Header and footer are drawn after BeginPage so they land on this page rather than
@@ -33,7 +33,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 242, Form3.RadioButton1.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 ' The band is centred on the dot. A dot at 243 gives a band from 240.5 to 245.5,
                 ' and the text baseline sits one unit below the dot at 242. At x 14 with width 185
                 ' it runs to 199.
@@ -50,7 +50,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 238, Form3.RadioButton2.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 236.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 236.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -62,7 +62,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 234, Form3.RadioButton3.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 232.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 232.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -74,7 +74,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 230, Form3.RadioButton4.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 228.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 228.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -86,7 +86,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 226, Form3.RadioButton5.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 224.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 224.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -100,7 +100,7 @@ Partial Public Class MDIParent1
                 ' below the dot instead of a single line.
                 .DrawMultilineText(20, 222, 180, 10, Form3.RadioButton6.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 ' Taller band (8.5) to cover the second wrapped line. It reaches from 216.5 up to
                 ' 225, two units above the dot at 223.
                 .Rectangle(14, 216.5, 185, 8.5, clsPDFCreator.pdfPathOptions.Filled, 0)
@@ -114,7 +114,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawMultilineText(20, 214, 180, 10, Form3.RadioButton7.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 ' A 15-high band, from 202.5 to 217.5, covers up to three wrapped lines. The next
                 ' item (the section 2 heading at 198) is placed below it for that reason. If the
                 ' option text grows past the band, the text runs outside the highlight.
@@ -132,7 +132,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 192, Form3.RadioButton8.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 190.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 190.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -144,7 +144,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 188, Form3.RadioButton9.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 186.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 186.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -156,7 +156,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 184, Form3.RadioButton10.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 182.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 182.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -168,7 +168,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 180, Form3.RadioButton11.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 178.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 178.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -180,7 +180,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawMultilineText(20, 176, 180, 10, Form3.RadioButton12.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 170.5, 185, 8.5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 170.5, 185, 8.5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -196,7 +196,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 158, Form3.CheckBox1.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 ' Rows are 4 apart but bands are 4.8 high. Two adjacent checked rows therefore
                 ' overlap by 0.8 (156.5 to 157.3 here), and the later band is painted over the
                 ' lower strip of the earlier one.
@@ -211,7 +211,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 154, Form3.CheckBox2.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 152.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 152.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -223,7 +223,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 150, Form3.CheckBox3.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 148.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 148.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -235,7 +235,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 146, Form3.CheckBox4.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 144.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 144.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -247,7 +247,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 142, Form3.CheckBox5.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 140.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 140.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -259,7 +259,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 138, Form3.CheckBox6.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 136.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 136.5, 185, 4.8, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -273,7 +273,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 122, Form3.RadioButton13.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 120.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 120.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -285,7 +285,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 118, Form3.RadioButton14.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 116.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 116.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -297,7 +297,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 114, Form3.RadioButton15.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 112.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 112.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -311,7 +311,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawText(20, 100, Form3.RadioButton16.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft, 0)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 98.5, 185, 5, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 98.5, 185, 5, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -323,7 +323,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawMultilineText(20, 96, 180, 10, Form3.RadioButton17.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 84.5, 185, 15, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 84.5, 185, 15, clsPDFCreator.pdfPathOptions.Stroked, 0)
@@ -335,7 +335,7 @@ Partial Public Class MDIParent1
                 .SetColorFill(RGB(80, 80, 80))
                 .DrawMultilineText(20, 82, 180, 10, Form3.RadioButton18.Text, "Fnt2", 8, clsPDFCreator.pdfTextAlign.pdfAlignLeft)
             Else
-                .SetColorFill(RGB(pgw, pgw, pgw))
+                .SetColorFill(RGB(HighlightGrey, HighlightGrey, HighlightGrey))
                 .Rectangle(14, 70.5, 185, 15, clsPDFCreator.pdfPathOptions.Filled, 0)
                 .SetColorFill(0)
                 .Rectangle(14, 70.5, 185, 15, clsPDFCreator.pdfPathOptions.Stroked, 0)

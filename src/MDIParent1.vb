@@ -50,15 +50,15 @@ Partial Public Class MDIParent1
                 MyReader.SetDelimiters("|")
                 MyReader.HasFieldsEnclosedInQuotes = False
                 Dim field As String
-                Dim fielder As String()
+                Dim lineFields As String()
 
                 ' The counter runs across all lines, so where the file breaks its lines does not
                 ' matter, only the overall field order.
                 Dim counter As Integer = 0
                 While Not MyReader.EndOfData
                     Try
-                        fielder = MyReader.ReadFields()
-                        For Each field In fielder
+                        lineFields = MyReader.ReadFields()
+                        For Each field In lineFields
 
                             fields(counter) = field
                             counter = counter + 1
