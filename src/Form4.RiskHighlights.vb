@@ -276,7 +276,7 @@ Partial Public Class Form4
     Friend WithEvents Label260 As System.Windows.Forms.Label
     Friend WithEvents Label262 As System.Windows.Forms.Label
 
-#Region "Einzelhafliste(Vorschlag)"
+#Region "Risk highlights"
 
     ''' <summary>
     ''' Every cell handler runs in the same order: clear everything, paint the related cells, then
@@ -609,8 +609,8 @@ Partial Public Class Form4
         '12
         Label85.BackColor = Color.White
         Label84.BackColor = Color.White
+        Label83.BackColor = Color.White
         Label82.BackColor = Color.White
-        Label81.BackColor = Color.White
         '13
         Label90.BackColor = Color.White
         Label89.BackColor = Color.White

@@ -1,6 +1,6 @@
 Partial Public Class MDIParent1
     Inherits System.Windows.Forms.Form
-#Region " Windows Form Designer generated code "
+#Region "PDF annex tables"
 
     ''' <summary>
     ''' Draws the first annex page with tables A.1 to A.4 and B.1. Y decreases down the page. Each

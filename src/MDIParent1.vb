@@ -79,10 +79,10 @@ Partial Public Class MDIParent1
 
             Try
                 ' Fields 4 and 5 are skipped here and applied to Form1's list boxes after it is shown.
-                Form5.TextBox1.Text = fields(0) 'Study nr
-                Form5.TextBox2.Text = fields(1)   'Date
-                Form5.TextBox3.Text = fields(2) 'Time
-                Form5.TextBox4.Text = fields(3) 'UserName
+                Form5.TextBox1.Text = fields(0) 'Code
+                Form5.TextBox2.Text = fields(1)   'Name
+                Form5.TextBox3.Text = fields(2) 'Address
+                Form5.TextBox4.Text = fields(3) 'Engineer name
 
                 ' Form1's combo boxes select by matching list item, while Form2's combo boxes below
                 ' take the text as is.
