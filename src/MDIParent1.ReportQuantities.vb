@@ -15,13 +15,7 @@ Partial Public Class MDIParent1
     Private Sub Page8()
         'PDF Page 8
         '---------------------------------------------
-        Dim PDF As clsPDFCreator
-
-
-        ' PDF is only a local alias of clPDF, so drawing through it adds to that same document
-        ' object.
-        PDF = clPDF
-        With PDF
+        With clPDF
 
             ' Everything up to EndPage is drawn onto this page, header and footer included.
             .BeginPage()
@@ -362,8 +356,5 @@ Partial Public Class MDIParent1
             .EndPage()
 
         End With
-        ' This only clears the local alias. clPDF still refers to the document, so later pages
-        ' keep adding to it.
-        PDF = Nothing
     End Sub
 End Class
